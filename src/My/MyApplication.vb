@@ -1,0 +1,15 @@
+Namespace My
+
+    Partial Friend Class MyApplication
+
+        Private Sub MyApplication_Shutdown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shutdown
+            ' SaveMySettingsOnExit is also set; this saves settings at shutdown as well.
+            My.Settings.Save()
+        End Sub
+
+        Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,70 @@
+Partial Class frm_main
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+    Implements Innovasys.Windows.Forms.DynamicHelp.IDynamicHelpContext
+
+    Friend WithEvents ComboItem16 As DevComponents.Editors.ComboItem
+    Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
+    Friend WithEvents buttonStyleOffice2007Blue As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents buttonStyleOffice2007Black As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents buttonStyleOffice2007Silver As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents buttonVistaGlass As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents buttonStyleCustom2 As DevComponents.DotNetBar.ColorPickerDropDown
+    Friend WithEvents bStyle2003 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bVS2005 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bStyleXP As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents bStyle2007Blue As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents tmr_progress As System.Windows.Forms.Timer
+    Friend WithEvents txt_otherinfo As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GalleryContainer1 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents GalleryContainer2 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents ButtonItem4 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents QBut_disconnect As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents CheckBoxItem1 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents CheckBoxItem2 As DevComponents.DotNetBar.CheckBoxItem
+    Friend WithEvents BalloonTip1 As DevComponents.DotNetBar.BalloonTip
+    Friend WithEvents IntIp_SPKNOW As DevComponents.Editors.IntegerInput
+    Friend WithEvents ControlContainerItem2 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents ControlContainerItem3 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents ControlContainerItem4 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents ControlContainerItem5 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents ControlContainerItem6 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents ControlContainerItem7 As DevComponents.DotNetBar.ControlContainerItem
+    Friend WithEvents ButtonItem2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem3 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem5 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem6 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ColorPickerDropDown2 As DevComponents.DotNetBar.ColorPickerDropDown
+    Friend WithEvents AppCommandTheme As DevComponents.DotNetBar.Command
+    Friend WithEvents ComboItem28 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem29 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem30 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem31 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem32 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem33 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem34 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem35 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem36 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem37 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem38 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem39 As DevComponents.Editors.ComboItem
+    Friend WithEvents RibbonPanel4 As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonPanel3 As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonBar4 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ItemContainer5 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ButtonItem48 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem49 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonPanel2 As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonBar2 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents QBut_write As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents QBut_read As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents QBut_dis As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonPanel1 As DevComponents.DotNetBar.RibbonPanel
+    Friend WithEvents RibbonBar1 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents QBut_new As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents QBut_load As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents QBut_save As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonTabItem1 As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents RibbonTabItem2 As DevComponents.DotNetBar.RibbonTabItem
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class mdi_Config
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ElementStyle2 As DevComponents.DotNetBar.ElementStyle
+    Friend WithEvents AdvTree3 As DevComponents.AdvTree.AdvTree
+    Friend WithEvents ColumnHeader7 As DevComponents.AdvTree.ColumnHeader
+    Friend WithEvents ColumnHeader10 As DevComponents.AdvTree.ColumnHeader
+    Friend WithEvents ColumnHeader16 As DevComponents.AdvTree.ColumnHeader
+    Friend WithEvents NodeConnector3 As DevComponents.AdvTree.NodeConnector
+    Friend WithEvents ElementStyle3 As DevComponents.DotNetBar.ElementStyle
+    Friend WithEvents ButtonItem11 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents LabelX54 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents CheckBoxX17 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents LabelX61 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ButtonX17 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX18 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX19 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX20 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX35 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX37 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX38 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX39 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX15 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX16 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX13 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX14 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX11 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX12 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX9 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX36 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX56 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX40 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX41 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX42 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX43 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX44 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX45 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX46 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX47 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX48 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX49 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX50 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX51 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX52 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX53 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX54 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents ButtonX55 As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX62 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TabControl5 As DevComponents.DotNetBar.TabControl
+    Friend WithEvents TabControlPanel20 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents TabItem19 As DevComponents.DotNetBar.TabItem
+End Class

@@ -1,0 +1,57 @@
+Partial Class mdi_Config
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CheckBoxX77 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX76 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX75 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX74 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX73 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX72 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX71 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX70 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX69 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX68 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX67 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CheckBoxX66 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents CBX_dualChannels As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents ComboItem29 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem30 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem31 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem32 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem33 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem34 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem35 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem36 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem37 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem38 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem39 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem40 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem41 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem42 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem43 As DevComponents.Editors.ComboItem
+    Friend WithEvents ComboItem44 As DevComponents.Editors.ComboItem
+    Friend WithEvents LabelX102 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents allCallEnable As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents messageScrollDisable As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents faultBitsEnable As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents transmissionFaultLEDLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents systemFaultLEDLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents transmissionFaultLED As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents systemFaultLED As Microsoft.VisualBasic.PowerPacks.OvalShape
+    Friend WithEvents rxPacketErrors As DevComponents.DotNetBar.LabelX
+    Friend WithEvents rxPacketErrorsLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents rxPacketTimeouts As DevComponents.DotNetBar.LabelX
+    Friend WithEvents rxPacketTimeoutsLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents rxPacketsOK As DevComponents.DotNetBar.LabelX
+    Friend WithEvents rxPacketsOKLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX103 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents DVAHoldTime As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents DVAHoldTimeLabel As DevComponents.DotNetBar.LabelX
+    Friend WithEvents vaActiveBuzzer As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents LabelX38_LCDContrast As DevComponents.DotNetBar.LabelX
+    Friend WithEvents IntegerInput1_LCD_Contrast As DevComponents.Editors.IntegerInput
+    Friend WithEvents altSurvFault As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents disablePTTLevel1 As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents EnableTimerRestarts As DevComponents.DotNetBar.Controls.CheckBoxX
+End Class
