@@ -26,12 +26,12 @@ Module USBAPI
 
     'Returns the number of USB devices attached whose VID & PID matches pVID_PID
     'If no device is connected returns MPUSB_FAIL which is defined to be zero
-    Public Declare Function MPUSBGetDeviceCount Lib "mpusbapi_NET.dll" Alias "_MPUSBGetDeviceCount" (ByRef pVID_PID As String) As Int32
+    Public Declare Function MPUSBGetDeviceCount Lib "mpusbapi_NET.dll" Alias "_MPUSBGetDeviceCount" (ByVal pVID_PID As String) As Int32
 
     'Each _successful_ call to MPUSBOpen will create a NEW handle
     'MPUSBOpen fails if there is no USB device attached whose VID and PID match pVID_PID
     'Returns INVALID_HANDLE_VALUE if the call fails
-    Public Declare Function MPUSBOpen Lib "mpusbapi_NET.dll" Alias "_MPUSBOpen" (ByVal instance As Int32, ByRef pVID_PID As String, ByRef pEP As String, ByVal dwDir As Int32, ByVal dwReserved As Int32) As Int32
+    Public Declare Function MPUSBOpen Lib "mpusbapi_NET.dll" Alias "_MPUSBOpen" (ByVal instance As Int32, ByVal pVID_PID As String, ByVal pEP As String, ByVal dwDir As Int32, ByVal dwReserved As Int32) As Int32
 
     'Returns TRUE if the handle is successfully closed else FALSE
     'A return value of false indicates that either the app has passed an
@@ -42,12 +42,12 @@ Module USBAPI
     'successive reads are accumulated in a buffer that is passed to
     'MPUSBRead. pLength should contain the size of pData.
     'Less than requested data will be returned if the specified timeout elapses
-    Public Declare Function MPUSBRead Lib "mpusbapi_NET.dll" Alias "_MPUSBRead" (ByVal handle As Int32, ByVal pData As Int32, ByVal dwLen As Int32, ByRef pLength As Int32, ByVal dwMilliseconds As Int32) As Int32
+    Public Declare Function MPUSBRead Lib "mpusbapi_NET.dll" Alias "_MPUSBRead" (ByVal handle As Int32, ByVal pData As Byte(), ByVal dwLen As Int32, ByRef pLength As Int32, ByVal dwMilliseconds As Int32) As Int32
 
     'MPUSBWrite writes pLength bytes from pData to the USB device
     'pLength should contain the number of bytes to be written
     'MPUSBWrite _tries_ to write pLength bytes within the specified timeout interval
-    Public Declare Function MPUSBWrite Lib "mpusbapi_NET.dll" Alias "_MPUSBWrite" (ByVal handle As Int32, ByVal pData As Int32, ByVal dwLen As Int32, ByRef pLength As Int32, ByVal dwMilliseconds As Int32) As Int32
+    Public Declare Function MPUSBWrite Lib "mpusbapi_NET.dll" Alias "_MPUSBWrite" (ByVal handle As Int32, ByVal pData As Byte(), ByVal dwLen As Int32, ByRef pLength As Int32, ByVal dwMilliseconds As Int32) As Int32
 
     'Reads up to dwLen bytes from the indicated pipe and stuff it in the pData buffer
     'The function will block until dwLen bytes are available or the timeout elapses
@@ -131,10 +131,10 @@ get_error:
         If (myOutPipe <> INVALID_HANDLE_VALUE) And (myInPipe <> INVALID_HANDLE_VALUE) Then 'Ensure valid USB connection
 
             'Send Packet to PIC MCU
-            If MPUSBWrite(myOutPipe, Marshal.UnsafeAddrOfPinnedArrayElement(SendData, 0).ToInt32, SendLength, BytesWritten, SendDelay) = MPUSB_SUCCESS Then
+            If MPUSBWrite(myOutPipe, SendData, SendLength, BytesWritten, SendDelay) = MPUSB_SUCCESS Then
 
                 'Read in response packet
-                If MPUSBRead(myInPipe, Marshal.UnsafeAddrOfPinnedArrayElement(ReceiveData, 0).ToInt32, ExpectedLength, ReceiveLength, ReceiveDelay) = MPUSB_SUCCESS Then
+                If MPUSBRead(myInPipe, ReceiveData, ExpectedLength, ReceiveLength, ReceiveDelay) = MPUSB_SUCCESS Then
                     ' A short reply returns 2 below without setting bUSBError, so callers must
                     ' check the return value as well as the flag.
                     If ReceiveLength = ExpectedLength Then Return 1

@@ -41,7 +41,7 @@ Partial Public Class frm_main
   ''' The base name must match the embedded WinFormStrings resource. GetString returns the text for
   ''' the current UI culture.
   ''' </summary>
-  Dim MyRS As ResourceManager = New ResourceManager("DALMELIA.WinFormStrings", GetType(frm_main).Assembly)
+  Public MyRS As ResourceManager = New ResourceManager("DALMELIA.WinFormStrings", GetType(frm_main).Assembly)
   ''' <summary>
   ''' In VB, an array declared with (n) holds n+1 elements. RT_routes has 129 bytes, and SEND_BUF
   ''' and RECEIVE_BUF have 257 each.

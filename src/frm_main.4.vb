@@ -332,7 +332,6 @@ nextconfig:
                 SEND_BUF(con1 + 6) = SYSCONFIG_wrt(con1) ' Single usable by system register
                 con1 = con1 + 1
             Loop
-            size = size - 64
             Do While size <> 0
                 Application.DoEvents()
                 ' Only one reply byte is requested. A matching echo of SEND_BUF(0) is the
@@ -340,7 +339,7 @@ nextconfig:
                 If USBAPI.SendReceivePacket(SEND_BUF, 256, RECEIVE_BUF, 1, 1000, 5000) = 1 Then
                     If RECEIVE_BUF(0) = SEND_BUF(0) Then
                         temp = 0
-                        Do While temp < 64
+                        Do While temp < 64 And con1 < 5120
                             SEND_BUF(temp + 6) = SYSCONFIG_wrt(con1)
                             temp = temp + 1 : con1 = con1 + 1
                         Loop

@@ -46,7 +46,7 @@ Partial Public Class frm_main
         Dim selectedFilePath As String
         If path = "" Then
             OpenFileDialog1.Title = MyRS.GetString("Z_LoadFile")
-            OpenFileDialog1.InitialDirectory = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\Melritec Calnoza\" & Application.ProductName
+            OpenFileDialog1.InitialDirectory = System.Environment.GetFolderPath(System.Environment.SpecialFolder.MyDocuments) & "\RenroRa\" & Application.ProductName
             OpenFileDialog1.CheckPathExists = True
             ' FileName is cleared first, so cancelling the dialog leaves an empty path and nothing
             ' is loaded.

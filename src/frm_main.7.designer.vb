@@ -45,8 +45,8 @@ Partial Class frm_main
     Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
     Friend WithEvents LabelX20 As DevComponents.DotNetBar.LabelX
     Friend WithEvents LVfaults As DevComponents.DotNetBar.Controls.ListViewEx
-    Friend WithEvents ColumnHeader21 As ColumnHeader
-    Friend WithEvents ColumnHeader22 As ColumnHeader
+    Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
     Friend WithEvents TabControlPanel15 As DevComponents.DotNetBar.TabControlPanel
     Friend WithEvents RibbonBar9 As DevComponents.DotNetBar.RibbonBar
     Friend WithEvents ItemContainer6 As DevComponents.DotNetBar.ItemContainer

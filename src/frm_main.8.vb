@@ -122,7 +122,7 @@ Partial Public Class frm_main
         Do
             ' The name is numbered from (1) upward until it is unused, so several backups on one
             ' day never overwrite each other. The date text follows the current culture.
-            mfilen = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Melritec Calnoza\" & Application.ProductName & "\Backups\Backupfile - " & Now.ToLongDateString & " (" & ccnt & ").bbc"
+            mfilen = System.Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\RenroRa\" & Application.ProductName & "\Backups\Backupfile - " & Now.ToLongDateString & " (" & ccnt & ").bbc"
             If My.Computer.FileSystem.FileExists(mfilen) Then
                 ccnt += 1
             Else

@@ -213,7 +213,7 @@ Public Class frm_printfunckeys
     Private Sub ButtonX2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX2.Click
         On Error GoTo filesaveerror
 
-        SaveFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\Melritec Calnoza\" & Application.ProductName
+        SaveFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\RenroRa\" & Application.ProductName
         SaveFileDialog1.CheckPathExists = True
         SaveFileDialog1.OverwritePrompt = True
         ' Cleared first so that an empty name after ShowDialog means the dialog was cancelled and

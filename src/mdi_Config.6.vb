@@ -138,7 +138,7 @@ Partial Public Class mdi_Config
                 ' it. Without this, a box disabled on an earlier refresh would stay disabled.
                 EnableTimerRestarts.Enabled = True
                 ' Each displayed minute covers 120 counts, and the value is rounded down, so 239
-                ' shows "1 mins" and 240 shows "2 mins". Values of 7320 and up show "None", and
+                ' shows "1 min" and 240 shows "2 mins". Values of 7320 and up show "None", and
                 ' that branch leaves the restart box alone.
                 Select Case tmpDVAtime
 
@@ -147,7 +147,7 @@ Partial Public Class mdi_Config
                         EnableTimerRestarts.Checked = False
                         EnableTimerRestarts.Enabled = False
                     Case Is < 240
-                        DVAHoldTime.Text = "1 mins"
+                        DVAHoldTime.Text = "1 min"
                     Case Is < 360
                         DVAHoldTime.Text = "2 mins"
                     Case Is < 480

@@ -30,6 +30,7 @@ Namespace DotNetBar
         Left
     End Enum
     Public Enum eCheckBoxStyle
+        CheckBox
         RadioButton
     End Enum
     Public Enum eColorSchemePart
@@ -48,6 +49,9 @@ Namespace DotNetBar
     Public Enum eDockSide
         Bottom
         Document
+        Left
+        Right
+        Top
     End Enum
     Public Enum eDotNetBarStyle
         Office2010
@@ -77,6 +81,7 @@ Namespace DotNetBar
     End Enum
     Public Enum eLayoutType
         DockContainer
+        Toolbar
     End Enum
     Public Enum eMenuVisibility
         VisibleAlways
@@ -151,5 +156,12 @@ Namespace AdvTree
         Auto
         Visible
         Hidden
+    End Enum
+End Namespace
+Namespace Editors
+    Public Enum eHorizontalAlignment
+        Left
+        Center
+        Right
     End Enum
 End Namespace
