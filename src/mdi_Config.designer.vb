@@ -709,6 +709,7 @@ Partial Class mdi_Config
         Me.TabControl4.Tabs.Add(Me.TabItem23)
         Me.TabControl4.Tabs.Add(Me.TabItem17)
         Me.TabControl4.Tabs.Add(Me.TabItem29)
+        Me.TabControl4.TabsVisible = False
         Me.TabControlPanel22.Controls.AddRange(New System.Windows.Forms.Control() {Me.LabelX10, Me.IntIp_type, Me.LabelX7, Me.IntIp_ID, Me.LabelX36, Me.lblIPnumD2M, Me.LabelX38, Me.lblIPnumBVR20, Me.LabelX40, Me.lblIPchannel, Me.LabelX98, Me.CBX_zoneCount, Me.LabelX102, Me.CBX_dualChannels, Me.LabelX15, Me.CBX_baudrate, Me.LabelX8, Me.CBX_parity, Me.CheckBoxX6, Me.CheckBoxX7, Me.LabelX9, Me.cmddec_PR, Me.Label45, Me.cmdinc_PR, Me.LabelX14, Me.IntIp_MAXBVR, Me.LabelX97})
         Me.TabControlPanel22.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControlPanel22.Name = "TabControlPanel22"
@@ -1521,6 +1522,7 @@ Partial Class mdi_Config
         Me.TabControl7.Controls.Add(Me.TabControlPanel29)
         Me.TabControl7.Tabs.Add(Me.TabItem27)
         Me.TabControl7.Tabs.Add(Me.TabItem28)
+        Me.TabControl7.TabsVisible = False
         Me.TabControlPanel28.Controls.AddRange(New System.Windows.Forms.Control() {Me.LabelX13, Me.cmddec_ACO, Me.LabelX4, Me.cmdinc_ACO, Me.LabelX22, Me.LV_aco, Me.LV_aco_Off})
         Me.TabControlPanel28.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControlPanel28.Name = "TabControlPanel28"
@@ -1859,6 +1861,7 @@ Partial Class mdi_Config
         Me.TabControl2.Tabs.Add(Me.TabItem12)
         Me.TabControl2.Tabs.Add(Me.TabItem25)
         Me.TabControl2.Tabs.Add(Me.TabItem26)
+        Me.TabControl2.TabsVisible = False
         Me.TabControlPanel10.Controls.AddRange(New System.Windows.Forms.Control() {Me.LabelX23})
         Me.TabControlPanel10.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TabControlPanel10.Name = "TabControlPanel10"
@@ -2299,6 +2302,7 @@ Partial Class mdi_Config
         Me.cmb_port.Location = New System.Drawing.Point(120, 10)
         Me.cmb_port.Name = "cmb_port"
         Me.cmb_port.Size = New System.Drawing.Size(200, 21)
+        Me.cmb_port.Text = "SELECT COMMS PORT"
         Me.ButtonX21.Location = New System.Drawing.Point(330, 8)
         Me.ButtonX21.Name = "ButtonX21"
         Me.ButtonX21.Size = New System.Drawing.Size(120, 26)

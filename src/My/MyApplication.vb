@@ -7,6 +7,10 @@ Namespace My
             My.Settings.Save()
         End Sub
 
+        ' Mono's Visual Basic runtime has no ClickOnce deployment: this program is never network-deployed.
+        Public Shadows ReadOnly Property IsNetworkDeployed As Boolean = False
+        Public Shadows ReadOnly Property Deployment As Object = Nothing
+
         Private Sub MyApplication_Startup(ByVal sender As Object, ByVal e As Microsoft.VisualBasic.ApplicationServices.StartupEventArgs) Handles Me.Startup
         End Sub
 

@@ -4,6 +4,7 @@ Namespace DotNetBar.Controls
         Inherits System.Windows.Forms.CheckBox
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public Property CheckValue As Object
+        Public Property Style As Object
         Private mStyle As eCheckBoxStyle
         ' As a radio button a click only checks it, and checking it clears its radio siblings.
         Public Property CheckBoxStyle As eCheckBoxStyle

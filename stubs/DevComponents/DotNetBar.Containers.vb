@@ -219,9 +219,25 @@ Namespace DotNetBar
         Public Event ItemClick As EventHandler
         Private ReadOnly m_Sites(8) As DockSite
         Private m_LayoutFile As String
+        Private m_Form As Form
         Public ReadOnly Property AutoDispatchShortcuts As New List(Of eShortcut)
         Public Property LicenseKey As String = ""
         Public Property ParentForm As Form
+            Get
+                Return m_Form
+            End Get
+            Set(ByVal value As Form)
+                m_Form = value
+                If value IsNot Nothing Then AddHandler value.Load, AddressOf FormLoad
+            End Set
+        End Property
+        ' The document dock site takes the place of the form's MDI client area, which would cover it.
+        Private Sub FormLoad(ByVal sender As Object, ByVal e As EventArgs)
+            If FillDockSite Is Nothing Then Return
+            For Each c As Control In m_Form.Controls
+                If TypeOf c Is MdiClient Then c.Visible = False
+            Next
+        End Sub
         Public Property ShowFullMenusOnHover As Boolean
         Public Property ShowResetButton As Boolean
         Public Property Style As eDotNetBarStyle
@@ -346,7 +362,7 @@ Namespace DotNetBar
     ' and below those the RibbonPanel of the selected tab.
     Public Class RibbonControl
         Inherits Panel
-        Private Const RowHeight As Integer = 29
+        Private Const RowHeight As Integer = 26
         Private ReadOnly m_Qat As New ItemFlow
         Private ReadOnly m_TabRow As New ItemFlow
         Private m_Selected As RibbonTabItem
@@ -428,11 +444,11 @@ Namespace DotNetBar
         Public Sub New()
             Items = New ItemList(Of BaseItem)(Me, Sub() ItemFlow.Fill(Me, Items))
             AutoSize = True : AutoSizeMode = AutoSizeMode.GrowAndShrink : WrapContents = False
-            Padding = New Padding(2, 2, 2, 18) : BorderStyle = BorderStyle.FixedSingle
+            Padding = New Padding(2, 0, 2, 16) : BorderStyle = BorderStyle.FixedSingle
         End Sub
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
-            TextRenderer.DrawText(e.Graphics, Text, Font, New Rectangle(0, ClientSize.Height - 17, ClientSize.Width, 16), ForeColor)
+            TextRenderer.DrawText(e.Graphics, Text, Font, New Rectangle(0, ClientSize.Height - 16, ClientSize.Width, 16), ForeColor)
         End Sub
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             MyBase.OnTextChanged(e) : Invalidate()

@@ -361,7 +361,7 @@ Namespace DotNetBar
             Dim l = ItemControl
             If l Is Nothing Then Return
             If Font IsNot Nothing Then l.Font = Font
-            If Width > 0 Then CType(l, Label).AutoSize = False : l.Width = Width
+            If Width > 0 Then CType(l, Label).AutoSize = False : l.Size = New Size(Width, CType(l, Label).PreferredHeight)
             l.Padding = New Padding(PaddingLeft, PaddingTop, PaddingRight, PaddingBottom)
         End Sub
         Friend Overrides Sub AddToMenu(ByVal items As ToolStripItemCollection)

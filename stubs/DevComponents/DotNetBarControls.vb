@@ -12,7 +12,8 @@ Namespace DotNetBar
     Public Class ButtonX
         Inherits System.Windows.Forms.Button
         Public Property ColorTable As eButtonColor
-        Public Property Style As eDotNetBarStyle
+        ' An Object, as the wizard binds it to the saved eStyle setting as well as setting an eDotNetBarStyle.
+        Public Property Style As Object
         Public Property TextAlignment As eButtonTextAlignment
         Public Property FocusCuesEnabled As Boolean = True
         Public Property Shape As RoundRectangleShapeDescriptor

@@ -40,6 +40,17 @@ Namespace Editors
                 Maximum = value
             End Set
         End Property
+        ' A see-through colour is kept as a setting only: the inner text box can't draw one.
+        Private mBackColor As Color
+        Public Overrides Property BackColor As Color
+            Get
+                Return If(mBackColor.IsEmpty, MyBase.BackColor, mBackColor)
+            End Get
+            Set(ByVal value As Color)
+                mBackColor = If(value.A = 255, Color.Empty, value)
+                If value.A = 255 Then MyBase.BackColor = value
+            End Set
+        End Property
         ' Kept within MinValue..MaxValue.
         Public Shadows Property Value As Integer
             Get
