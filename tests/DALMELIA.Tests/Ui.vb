@@ -50,6 +50,17 @@ Public Module Ui
         End While
     End Sub
 
+    ''' <summary>
+    ''' Answers the modal dialogs that open on the UI thread, as a person would, until disposed: each
+    ''' reply in turn, a DialogResult for a message box, a path for a file dialog (typed into its
+    ''' file name box and accepted; "" cancels it). Past the replies, message boxes get Cancel.
+    ''' </summary>
+    Public Function Answer(ParamArray replies() As Object) As DialogAnswers
+        Dim a As New DialogAnswers(replies)
+        Run(Sub() a.Start())
+        Return a
+    End Function
+
     ''' <summary>The program's main window, shown as My.Application shows it.</summary>
     Public Function MainForm() As frm_main
         Dim f As frm_main = Nothing
@@ -60,3 +71,45 @@ Public Module Ui
         Return f
     End Function
 End Module
+
+Public Class DialogAnswers
+    Implements IDisposable
+
+    ''' <summary>The text of each message box answered, in order.</summary>
+    Public ReadOnly Property Seen As New List(Of String)
+    Private ReadOnly Replies As Queue(Of Object)
+    Private WithEvents Clock As System.Windows.Forms.Timer
+
+    Public Sub New(ByVal replies() As Object)
+        Me.Replies = New Queue(Of Object)(replies)
+    End Sub
+
+    Friend Sub Start()
+        Clock = New System.Windows.Forms.Timer With {.Interval = 50}
+        Clock.Start()
+    End Sub
+
+    Private Sub Clock_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Clock.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible Then Continue For
+            Select Case f.GetType().Name
+                Case "MessageBoxForm"
+                    Seen.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                    f.DialogResult = If(Replies.Count > 0 AndAlso TypeOf Replies.Peek() Is DialogResult, CType(Replies.Dequeue(), DialogResult), DialogResult.Cancel)
+                Case "DialogForm"
+                    Dim path = If(Replies.Count > 0 AndAlso TypeOf Replies.Peek() Is String, CStr(Replies.Dequeue()), "")
+                    If path = "" Then
+                        f.CancelButton.PerformClick()
+                    Else
+                        Dim nameBox = f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+                        nameBox.Text = path
+                        f.AcceptButton.PerformClick()
+                    End If
+            End Select
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Run(Sub() Clock.Dispose())
+    End Sub
+End Class
