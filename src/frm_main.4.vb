@@ -41,12 +41,12 @@ Partial Public Class frm_main
             RF_1.Tooltip = ""
         Else
             char_loc = templen
-            ' Scans back from the last character to the last backslash, and the label shows only
-            ' the name after it. Example: "C:\a\cfg.bbc" gives "&1. cfg.bbc".
-            Do While Mid(My.Settings.Recent_File_1, char_loc, 1) <> "\"
+            ' Scans back from the last character to the last backslash or slash, and the label
+            ' shows only the name after it. Example: "C:\a\cfg.bbc" gives "&1. cfg.bbc".
+            Do While Mid(My.Settings.Recent_File_1, char_loc, 1) <> "\" And Mid(My.Settings.Recent_File_1, char_loc, 1) <> "/"
                 char_loc = char_loc - 1
                 If char_loc = 0 Then
-                    ' A stored path with no backslash stops loading here after four
+                    ' A stored path with no backslash or slash stops loading here after four
                     ' saverecentfiles("") calls. Later entries keep their current labels.
                     saverecentfiles("")
                     saverecentfiles("")
@@ -74,7 +74,7 @@ Partial Public Class frm_main
             RF_2.Tooltip = ""
         Else
             char_loc = templen
-            Do While Mid(My.Settings.Recent_File_2, char_loc, 1) <> "\"
+            Do While Mid(My.Settings.Recent_File_2, char_loc, 1) <> "\" And Mid(My.Settings.Recent_File_2, char_loc, 1) <> "/"
                 char_loc = char_loc - 1
                 If char_loc = 0 Then
                     saverecentfiles("")
@@ -101,7 +101,7 @@ Partial Public Class frm_main
             RF_3.Tooltip = ""
         Else
             char_loc = templen
-            Do While Mid(My.Settings.Recent_File_3, char_loc, 1) <> "\"
+            Do While Mid(My.Settings.Recent_File_3, char_loc, 1) <> "\" And Mid(My.Settings.Recent_File_3, char_loc, 1) <> "/"
                 char_loc = char_loc - 1
                 If char_loc = 0 Then
                     saverecentfiles("")
@@ -129,7 +129,7 @@ Partial Public Class frm_main
             Exit Sub
         Else
             char_loc = templen
-            Do While Mid(My.Settings.Recent_File_4, char_loc, 1) <> "\"
+            Do While Mid(My.Settings.Recent_File_4, char_loc, 1) <> "\" And Mid(My.Settings.Recent_File_4, char_loc, 1) <> "/"
                 char_loc = char_loc - 1
                 If char_loc = 0 Then
                     saverecentfiles("")
@@ -233,6 +233,7 @@ Partial Public Class frm_main
         On Error Resume Next
         ' Test mode is turned off while the device is still open, before CloseMPUSBDevice.
         DisableTestMode()
+        SYSUNLOCKED = False : TESTUNLOCKED = False ' A device plugged in next asks for its own password.
         lbl_USBlink.Text = MyRS.GetString("Z_Disconnectedstr")
         USBprogbar.Value = 0
         QBut_read.Enabled = False
@@ -439,7 +440,7 @@ nextconfig:
                 ' Find current filename
                 fstart = Len(SaveFileDialog1.FileName) : tlen = 0
                 tstr = Mid(SaveFileDialog1.FileName, fstart)
-                Do Until tstr = "\"
+                Do Until tstr = "\" Or tstr = "/"
                     fstart = fstart - 1
                     tlen = tlen + 1
                     tstr = Mid(SaveFileDialog1.FileName, fstart, 1)
@@ -456,7 +457,7 @@ ERR_:
         MsgBox("An error was detected upon saving configuration file..." & vbCrLf & vbCrLf & "Error code : " & Err.Number & vbCrLf & vbCrLf & "Error description : " & Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "BVRD file save error")
     End Sub
     ''' <summary>
-    ''' Sets the tab text to the file name after the last backslash. Example: "C:\cfg\a.bbc" has 12
+    ''' Sets the tab text to the file name after the last backslash or slash. Example: "C:\cfg\a.bbc" has 12
     ''' characters with its last backslash at 7, so the tab reads "a.bbc - " followed by the tab
     ''' count. Names of 4 characters or fewer leave the text unchanged.
     ''' </summary>
@@ -467,7 +468,7 @@ ERR_:
         If tlen > 4 Then
             fstart = tlen
             tstr = ""
-            Do Until tstr = "\"
+            Do Until tstr = "\" Or tstr = "/"
                 tstr = Mid(filename, fstart, 1)
                 fstart = fstart - 1
             Loop

@@ -44,8 +44,8 @@ Public Class frm_printfunckeys
 
     ''' <summary>
     ''' Appends one key's record, whose first byte is the mode (0 to 4); any other value adds only
-    ''' the separator. Mode 3 reads a 7-bit mask from +2 to +19 and mode 4 an 8-bit mask from +1 to
-    ''' +16, so both fit the 20-byte record.
+    ''' the separator. Mode 3 reads a 7-bit mask from +2 to +19 and mode 4 an 8-bit mask from +2 to
+    ''' +17, so both fit the 20-byte record.
     ''' </summary>
     Private Function domodes(ByVal myindex As Integer, ByVal mystring As String) As String
         If TEMPCONFIG(myindex) = 0 Then
@@ -63,7 +63,7 @@ Public Class frm_printfunckeys
             mystring = mystring & "MODE : CHANNEL MODE" & vbCrLf
 
             mystring = mystring & "SET/CLEAR : "
-            If (TEMPCONFIG(myindex) And 128) Then
+            If (TEMPCONFIG(myindex + 1) And 128) Then
                 mystring = mystring & "CLEAR" & vbCrLf
             Else
                 mystring = mystring & "SET" & vbCrLf
@@ -142,7 +142,7 @@ Public Class frm_printfunckeys
 
             mystring = mystring & "MODE : GROUP" & vbCrLf
 
-            myindex = myindex + 1
+            myindex = myindex + 2
 
             mystring = mystring & "ALLOCATED BUTTONS : " & vbCrLf
 

@@ -36,6 +36,7 @@ Namespace AdvTree
         End Sub
         ' Nodes were added, removed, shown, hidden, expanded or collapsed.
         Friend Sub Changed()
+            Console.Error.WriteLine("DBG changed " & Name & " upd=" & mUpdates)
             mDirty = True
             If mUpdates = 0 Then Rebuild()
         End Sub
@@ -44,6 +45,7 @@ Namespace AdvTree
             Dim top As ListViewItem = If(Items.Count > 0, TopItem, Nothing)
             Dim rows As New List(Of ListViewItem)
             AddRows(Nodes, rows)
+            Console.Error.WriteLine("DBG rebuild " & Name & " rows=" & rows.Count)
             Items.Clear()
             Items.AddRange(rows.ToArray())
             If top IsNot Nothing AndAlso top.ListView Is Me Then TopItem = top
@@ -78,6 +80,7 @@ Namespace AdvTree
         End Function
         Protected Overrides Sub OnMouseDoubleClick(ByVal e As MouseEventArgs)
             Dim it As ListViewItem = GetItemAt(e.X, e.Y)
+            Console.Error.WriteLine("DBG dblclick " & Name & " " & (it IsNot Nothing))
             If it IsNot Nothing Then
                 Dim n As Node = CType(it.Tag, Node)
                 n.Expanded = Not n.Expanded
