@@ -47,7 +47,12 @@ Namespace AdvTree
             AddRows(Nodes, rows)
             Console.Error.WriteLine("DBG rebuild " & Name & " rows=" & rows.Count)
             Items.Clear()
+            Try
             Items.AddRange(rows.ToArray())
+            Catch ex As Exception
+                Console.Error.WriteLine("DBG ex " & ex.ToString())
+            End Try
+            Console.Error.WriteLine("DBG items " & Items.Count & " visible=" & Visible & " enabled=" & Enabled & " size=" & Size.ToString())
             If top IsNot Nothing AndAlso top.ListView Is Me Then TopItem = top
         End Sub
         Private Sub AddRows(ByVal list As NodeCollection, ByVal rows As List(Of ListViewItem))
@@ -221,7 +226,7 @@ Namespace AdvTree
             Dim mark As String = ""
             If Nodes.Count > 0 OrElse mExpandVisibility = eNodeExpandVisibility.Visible Then mark = If(mExpanded, "- ", "+ ")
             For i As Integer = 0 To Cells.Count - 1
-                Dim t As String = If(i = 0, mark, "") & Cells(i).Text
+                Dim t As String = If(i = 0, mark, "") & Replace(Cells(i).Text, Chr(0), " ")
                 If i >= mRow.SubItems.Count Then
                     mRow.SubItems.Add(t)
                 ElseIf mRow.SubItems(i).Text <> t Then
