@@ -296,6 +296,9 @@ Partial Public Class mdi_Config
 
     Private Sub frm_main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
+        ' Mono's Application.Exit raises this only after the main window has disposed the tab,
+        ' when there is nothing left to save and a message box would hold the program open.
+        If IsDisposed Then Exit Sub
         ' The port is closed before the question is asked, so it is closed whatever the answer.
         RS485_comms.Close()
 

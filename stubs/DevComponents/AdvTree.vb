@@ -226,7 +226,7 @@ Namespace AdvTree
             Dim mark As String = ""
             If Nodes.Count > 0 OrElse mExpandVisibility = eNodeExpandVisibility.Visible Then mark = If(mExpanded, "- ", "+ ")
             For i As Integer = 0 To Cells.Count - 1
-                Dim t As String = If(i = 0, mark, "") & Replace(Cells(i).Text, Chr(0), " ")
+                Dim t As String = If(i = 0, mark, "") & Replace(Cells(i).Text, Chr(0), "?")
                 If i >= mRow.SubItems.Count Then
                     mRow.SubItems.Add(t)
                 ElseIf mRow.SubItems(i).Text <> t Then
