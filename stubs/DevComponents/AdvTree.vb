@@ -36,7 +36,6 @@ Namespace AdvTree
         End Sub
         ' Nodes were added, removed, shown, hidden, expanded or collapsed.
         Friend Sub Changed()
-            Console.Error.WriteLine("DBG changed " & Name & " upd=" & mUpdates)
             mDirty = True
             If mUpdates = 0 Then Rebuild()
         End Sub
@@ -45,14 +44,8 @@ Namespace AdvTree
             Dim top As ListViewItem = If(Items.Count > 0, TopItem, Nothing)
             Dim rows As New List(Of ListViewItem)
             AddRows(Nodes, rows)
-            Console.Error.WriteLine("DBG rebuild " & Name & " rows=" & rows.Count)
             Items.Clear()
-            Try
             Items.AddRange(rows.ToArray())
-            Catch ex As Exception
-                Console.Error.WriteLine("DBG ex " & ex.ToString())
-            End Try
-            Console.Error.WriteLine("DBG items " & Items.Count & " visible=" & Visible & " enabled=" & Enabled & " size=" & Size.ToString())
             If top IsNot Nothing AndAlso top.ListView Is Me Then TopItem = top
         End Sub
         Private Sub AddRows(ByVal list As NodeCollection, ByVal rows As List(Of ListViewItem))
@@ -85,7 +78,6 @@ Namespace AdvTree
         End Function
         Protected Overrides Sub OnMouseDoubleClick(ByVal e As MouseEventArgs)
             Dim it As ListViewItem = GetItemAt(e.X, e.Y)
-            Console.Error.WriteLine("DBG dblclick " & Name & " " & (it IsNot Nothing))
             If it IsNot Nothing Then
                 Dim n As Node = CType(it.Tag, Node)
                 n.Expanded = Not n.Expanded
@@ -226,7 +218,7 @@ Namespace AdvTree
             Dim mark As String = ""
             If Nodes.Count > 0 OrElse mExpandVisibility = eNodeExpandVisibility.Visible Then mark = If(mExpanded, "- ", "+ ")
             For i As Integer = 0 To Cells.Count - 1
-                Dim t As String = If(i = 0, mark, "") & Replace(Cells(i).Text, Chr(0), "?")
+                Dim t As String = If(i = 0, mark, "") & Cells(i).Text
                 If i >= mRow.SubItems.Count Then
                     mRow.SubItems.Add(t)
                 ElseIf mRow.SubItems(i).Text <> t Then
