@@ -4,27 +4,30 @@
 Public Class TextPrint
     Inherits Printing.PrintDocument
 
-    Private ReadOnly mText As String
-    Private mPos As Integer
+    Private ReadOnly mLines As String()
+    Private mLine As Integer
     Public Property Font As Font = New Font("Courier New", 10)
 
     Public Sub New(ByVal text As String)
-        mText = text
+        mLines = text.Replace(vbCr, "").Split(vbLf)
     End Sub
 
     Protected Overrides Sub OnBeginPrint(ByVal e As Printing.PrintEventArgs)
         MyBase.OnBeginPrint(e)
-        mPos = 0
+        mLine = 0
     End Sub
 
+    ' Line by line, as many as fit between the margins (at least one, so that a page always
+    ' moves the print on).
     Protected Overrides Sub OnPrintPage(ByVal e As Printing.PrintPageEventArgs)
         MyBase.OnPrintPage(e)
-        Dim chars, lines As Integer
-        Dim fmt As New StringFormat(StringFormat.GenericTypographic)
-        Dim area As New SizeF(e.MarginBounds.Width, e.MarginBounds.Height - Font.GetHeight(e.Graphics))
-        e.Graphics.MeasureString(mText.Substring(mPos), Font, area, fmt, chars, lines)
-        e.Graphics.DrawString(mText.Substring(mPos, chars), Font, Brushes.Black, e.MarginBounds, fmt)
-        mPos += chars
-        e.HasMorePages = chars > 0 AndAlso mPos < mText.Length
+        Dim height As Single = Font.GetHeight(e.Graphics)
+        Dim y As Single = e.MarginBounds.Top
+        Do While mLine < mLines.Length AndAlso (y = e.MarginBounds.Top OrElse y + height <= e.MarginBounds.Bottom)
+            e.Graphics.DrawString(mLines(mLine), Font, Brushes.Black, e.MarginBounds.Left, y)
+            y += height
+            mLine += 1
+        Loop
+        e.HasMorePages = mLine < mLines.Length
     End Sub
 End Class

@@ -266,6 +266,7 @@ Bailout:
     Else
       Me.Location = My.Settings.my_location
     End If
+    Me.Size = My.Settings.WinSize
     Me.RibbonControl1.SelectedRibbonTabItem = Me.RibbonTabItem1
     ' The layout file lives in the startup folder and is named after the product with "_settings"
     ' appended.

@@ -156,7 +156,9 @@ Public Class frm_wizard
         IntegerInput2.Value = 2
         IntegerInput2.Text = IntegerInput2.Value
 
-        ' ComboBoxEx1 holds 8 items, and createnewfile stores this index in byte 66.
+        ' ComboBoxEx1 holds 8 items, and createnewfile stores this index in byte 66, so the box
+        ' takes no typed text, which would leave no index.
+        ComboBoxEx1.DropDownStyle = ComboBoxStyle.DropDownList
         ComboBoxEx1.SelectedIndex = 3
 
         IntegerInput4.Value = 1

@@ -15,6 +15,8 @@
  *   ls_faults.txt  live values 3: 16 fault bytes, ADC high, ADC low, PWM count (zeros)
  *   switches.txt   the 23 switch status bytes answered in test mode (255)
  *   testmode.txt   written here: "on lcd=N surveillance=B requests=R" or "off"
+ *   unplug.txt     a block number: a read or write of that block finds the board pulled out
+ *                  (the folder is renamed to <folder>-unplugged), so a transfer fails mid-way
  * No folder (unset or missing) means no device plugged in.
  */
 
@@ -162,6 +164,17 @@ static int answer(const unsigned char *cmd, int len)
     return 0;
 }
 
+/* The board is pulled out as the command for the block named in unplug.txt arrives. */
+static void unplug(const unsigned char *cmd)
+{
+    unsigned char block;
+    char to[4096];
+    if ((cmd[0] == 0x01 || cmd[0] == 0x81) && read_numbers("unplug.txt", &block, 1) && block == cmd[2]) {
+        snprintf(to, sizeof to, "%s-unplugged", device());
+        rename(device(), to);
+    }
+}
+
 int _MPUSBGetDeviceCount(const char *vid_pid)
 {
     (void)vid_pid;
@@ -193,6 +206,7 @@ int _MPUSBWrite(int handle, const unsigned char *data, int len, int *written, in
     (void)ms;
     *written = 0;
     reply_ready = 0;
+    if (len >= 3) unplug(data);
     if (handle != 1 || !out_open || device() == NULL) {
         last_error = ERROR_INVALID_HANDLE;
         return 0;

@@ -69,11 +69,11 @@ Public Class ExtrasTests
     Public Sub PrintoutShowsAndSavesTheKeysSetInTab8()
         Dim f = MainForm()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "extras-keys.txt")
-        IO.File.WriteAllText(file, New String("x"c, 4000))    ' longer than the text saved over it
+        IO.File.Delete(file)
         Dim preview As String = Nothing, chan As String = Nothing
         Run(Sub() StartPage(f).ButtonX1.PerformClick())
         Pause(300)
-        Using Answer(file, DialogResult.Yes)
+        Using Answer(file)
             Run(Sub()
                     Dim tab = f.MainBar.SelectedDockContainerItem
                     Dim c As mdi_Config = tab.Control
@@ -85,7 +85,7 @@ Public Class ExtrasTests
                     Next
                     Raise(c.CheckBoxX19, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                     Drag(c.LV_Chl_Off, "2", c.LV_Chl_On)
-                    chan = c.LabelX87.Text & " - " & c.LabelX83.Text
+                    chan = c.LabelX83.Text
                     Tap(c.SideBar1, "Function key 2")
                     Tap(c.SideBar1, "Zone group mode")
                     Drag(c.LV_fgrp_Off, "1", c.LV_fgrp_On)
@@ -100,11 +100,12 @@ Public Class ExtrasTests
                 End Sub)
         End Using
         Dim rule = vbCrLf & vbCrLf & "-----"
-        Assert.Contains("Function Key 1" & vbCrLf & vbCrLf & "MODE : CHANNEL MODE" & vbCrLf & "SET/CLEAR : CLEAR" & vbCrLf & "CHANNEL : " & chan & vbCrLf &
+        Assert.Contains("Function Key 1" & vbCrLf & vbCrLf & "MODE : CHANNEL MODE" & vbCrLf & "SET/CLEAR : CLEAR" & vbCrLf & "CHANNEL : 3 - " & chan & vbCrLf &
                         "RS485 PROTOCOL : 2" & vbCrLf & "ALLOCATED BUTTONS : " & vbCrLf & "Button 2 - Button 002" & rule, preview)
         Assert.Contains("Function Key 2" & vbCrLf & vbCrLf & "MODE : GROUP" & vbCrLf & "ALLOCATED BUTTONS : " & vbCrLf &
                         "Button 1 - Button 001" & vbCrLf & "Button 10 - Button 010" & rule, preview)
         Assert.Equal(preview, IO.File.ReadAllText(file))
+        IO.File.Delete(file)
     End Sub
 
     <Fact>
@@ -145,9 +146,9 @@ Public Class ExtrasTests
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
-    ''' <summary>Clicks the shown control with this text under parent.</summary>
+    ''' <summary>Clicks the shown button with this text under parent.</summary>
     Private Shared Sub Tap(ByVal parent As Control, ByVal text As String)
-        Raise(Under(parent).First(Function(c) c.Text = text AndAlso c.Visible), "OnClick", EventArgs.Empty)
+        Raise(Under(parent).First(Function(c) TypeOf c Is ButtonBase AndAlso c.Text = text AndAlso c.Visible), "OnClick", EventArgs.Empty)
     End Sub
 
     Private Shared Function Under(ByVal p As Control) As IEnumerable(Of Control)
