@@ -1628,6 +1628,7 @@ Partial Class mdi_Config
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(120, 20)
         Me.TextBox1.MaxLength = 10
+        Me.TextBox1.ButtonCustom.Visible = True
         'cmdinc_ZN
         Me.cmdinc_ZN.Location = New System.Drawing.Point(390, 20)
         Me.cmdinc_ZN.Name = "cmdinc_ZN"
@@ -1648,6 +1649,7 @@ Partial Class mdi_Config
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New System.Drawing.Size(120, 20)
         Me.TextBox2.MaxLength = 10
+        Me.TextBox2.ButtonCustom.Visible = True
         'cmdinc_IP
         Me.cmdinc_IP.Location = New System.Drawing.Point(390, 55)
         Me.cmdinc_IP.Name = "cmdinc_IP"
@@ -1668,6 +1670,7 @@ Partial Class mdi_Config
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(120, 20)
         Me.TextBox3.MaxLength = 10
+        Me.TextBox3.ButtonCustom.Visible = True
         'cmdinc_DVA
         Me.cmdinc_DVA.Location = New System.Drawing.Point(390, 90)
         Me.cmdinc_DVA.Name = "cmdinc_DVA"
@@ -1688,6 +1691,7 @@ Partial Class mdi_Config
         Me.TextBox4.Name = "TextBox4"
         Me.TextBox4.Size = New System.Drawing.Size(120, 20)
         Me.TextBox4.MaxLength = 10
+        Me.TextBox4.ButtonCustom.Visible = True
         'cmdinc_FLT
         Me.cmdinc_FLT.Location = New System.Drawing.Point(390, 125)
         Me.cmdinc_FLT.Name = "cmdinc_FLT"

@@ -8,7 +8,7 @@ Imports DevComponents.DotNetBar
 Public Class DocumentTests
     Implements IDisposable
 
-    Private ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dalmelia-documents")).FullName
+    Private ReadOnly Dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "dalmelia-documents-" & Process.GetCurrentProcess().Id)).FullName
     Private ReadOnly Recent As String() = {My.Settings.Recent_File_1, My.Settings.Recent_File_2, My.Settings.Recent_File_3, My.Settings.Recent_File_4}
 
     <Fact>
