@@ -44,10 +44,10 @@ Public Class ExtrasTests
     <Fact>
     Public Sub WizardWritesOnlyWhenUnlockedAndItsBoxSetsRunwizard()
         Dim f = MainForm()
-        Dim was = My.Settings.Runwizard
+        Dim was = My.Settings.Runwizard, unlocked = f.SYSUNLOCKED
         Using a = Answer(DialogResult.OK)
             Run(Sub()
-                    Assert.False(f.SYSUNLOCKED)
+                    f.SYSUNLOCKED = False
                     Dim w = My.MyProject.Forms.frm_wizard
                     w.Show(f)
                     w.CheckBoxX5.Checked = True
@@ -61,6 +61,7 @@ Public Class ExtrasTests
                     Assert.StartsWith("Wizard file - ", f.MainBar.SelectedDockContainerItem.Text)
                     CloseTab(f, f.MainBar.SelectedDockContainerItem)
                     My.Settings.Runwizard = was
+                    f.SYSUNLOCKED = unlocked
                 End Sub)
         End Using
     End Sub
