@@ -98,13 +98,10 @@ Public Class DialogAnswers
                     f.DialogResult = If(Replies.Count > 0 AndAlso TypeOf Replies.Peek() Is DialogResult, CType(Replies.Dequeue(), DialogResult), DialogResult.Cancel)
                 Case "DialogForm"
                     Dim path = If(Replies.Count > 0 AndAlso TypeOf Replies.Peek() Is String, CStr(Replies.Dequeue()), "")
-                    If path = "" Then
-                        f.CancelButton.PerformClick()
-                    Else
-                        Dim nameBox = f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-                        nameBox.Text = path
-                        f.AcceptButton.PerformClick()
-                    End If
+                    If path <> "" Then f.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                    ' Clicked after this tick returns, so that a message box the click opens is answered too.
+                    Dim button = If(path = "", f.CancelButton, f.AcceptButton)
+                    f.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
             End Select
         Next
     End Sub
