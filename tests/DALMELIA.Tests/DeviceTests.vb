@@ -50,6 +50,19 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub ConnectingBacksUpTheDeviceWhenAutoBackupIsAlways()
+        Dim backups = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "RenroRa", Application.ProductName, "Backups")
+        Dim before = Directory.GetFiles(backups)
+        Run(Sub() My.Settings.Auto_backup = 2)
+        Using Answer()
+            Plug()
+        End Using
+        Dim made = Directory.GetFiles(backups).Except(before).Single()
+        Assert.Equal(Pattern(), File.ReadAllBytes(made).Skip(34).Take(5120).ToArray())
+        File.Delete(made)
+    End Sub
+
+    <Fact>
     Public Sub PasswordDialogUnlocksOnlyWithTheDevicePassword()
         Plug()
         Using a = Answer(DialogResult.OK, DialogResult.OK)
@@ -213,11 +226,6 @@ Public Class DeviceTests
     Private Shared Sub Enter(ByVal box As Control, ByVal text As String)
         box.Text = text
         box.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
-    Private Shared Sub Click(ByVal item As BaseItem)
-        Assert.True(item.Enabled)
-        GetType(BaseItem).GetMethod("RaiseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, Nothing)
     End Sub
 
     ''' <summary>Unplugs the board, lets tmr_USB notice, and closes the tabs the test opened.</summary>

@@ -204,11 +204,6 @@ Public Class DocumentTests
         Return Text.Encoding.ASCII.GetString(b, start, count)
     End Function
 
-    ''' <summary>Clicks a ribbon or menu item, as its button or menu entry does.</summary>
-    Private Shared Sub Click(ByVal item As BaseItem)
-        GetType(BaseItem).GetMethod("RaiseClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, Nothing)
-    End Sub
-
     ''' <summary>Raises a control's own event method, as Windows Forms does for a user's input.</summary>
     Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
         c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})

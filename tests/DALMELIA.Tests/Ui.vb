@@ -61,6 +61,12 @@ Public Module Ui
         Return a
     End Function
 
+    ''' <summary>Clicks an enabled ribbon or menu item, as its button or menu entry does.</summary>
+    Public Sub Click(ByVal item As DevComponents.DotNetBar.BaseItem)
+        Assert.True(item.Enabled)
+        GetType(DevComponents.DotNetBar.BaseItem).GetMethod("RaiseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)
+    End Sub
+
     ''' <summary>The program's main window, shown as My.Application shows it.</summary>
     Public Function MainForm() As frm_main
         Dim f As frm_main = Nothing
