@@ -15,8 +15,9 @@
  *   ls_faults.txt  live values 3: 16 fault bytes, ADC high, ADC low, PWM count (zeros)
  *   switches.txt   the 23 switch status bytes answered in test mode (255)
  *   testmode.txt   written here: "on lcd=N surveillance=B requests=R" or "off"
- *   unplug.txt     a block number: a read or write of that block finds the board pulled out
- *                  (the folder is renamed to <folder>-unplugged), so a transfer fails mid-way
+ *   unplug.txt     a block number, then optionally a command (1 read, 129 write): that command
+ *                  (else a read or write) of that block finds the board pulled out (the folder
+ *                  is renamed to <folder>-unplugged), so a transfer fails mid-way
  * No folder (unset or missing) means no device plugged in.
  */
 
@@ -167,9 +168,10 @@ static int answer(const unsigned char *cmd, int len)
 /* The board is pulled out as the command for the block named in unplug.txt arrives. */
 static void unplug(const unsigned char *cmd)
 {
-    unsigned char block;
+    unsigned char at[2];
     char to[4096];
-    if ((cmd[0] == 0x01 || cmd[0] == 0x81) && read_numbers("unplug.txt", &block, 1) && block == cmd[2]) {
+    int n = read_numbers("unplug.txt", at, 2);
+    if ((cmd[0] == 0x01 || cmd[0] == 0x81) && n > 0 && at[0] == cmd[2] && (n == 1 || at[1] == cmd[0])) {
         snprintf(to, sizeof to, "%s-unplugged", device());
         rename(device(), to);
     }

@@ -156,6 +156,20 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub WriteWhoseReadBackFailsOffersARetryThatWritesAgain()
+        Put("unplug.txt", "40 1")
+        Unlock()
+        Using a = Answer(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
+            Run(Sub()
+                    Click(F.QBut_new)
+                    Click(F.QBut_write)
+                    Assert.Equal({"Z_Uploadprompt", "Z_Verifyfailprompt", "Z_Uploadfailstr"}.Select(AddressOf F.MyRS.GetString), a.Seen)
+                End Sub)
+            Unplugged()
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub LiveViewShowsTheDeviceRoutesAndModuleFaults()
         Put("zones.txt", "8") : Put("routes.txt", "3 0 5") : Put("bvr_faults.txt", "72")
         Plug()
