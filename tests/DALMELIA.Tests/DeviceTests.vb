@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DevComponents.DotNetBar
 
 ''' <summary>
@@ -239,7 +238,7 @@ Public Class DeviceTests
     ''' <summary>Types the text into the box and presses Enter.</summary>
     Private Shared Sub Enter(ByVal box As Control, ByVal text As String)
         box.Text = text
-        box.GetType().GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+        Raise(box, "OnKeyDown", New KeyEventArgs(Keys.Enter))
     End Sub
 
     ''' <summary>Unplugs the board, lets tmr_USB notice, and closes the tabs the test opened.</summary>
@@ -250,8 +249,7 @@ Public Class DeviceTests
         Next
         Run(Sub()
                 For Each opened In F.MainBar.Items.OfType(Of DockContainerItem)().Except(Tabs).ToList()
-                    F.MainBar.Items.Remove(opened)
-                    opened.Control.Dispose()
+                    CloseTab(F, opened)
                 Next
                 My.Settings.Auto_backup = Kept(0) : My.Settings.Auto_read = Kept(1) : My.Settings.Runwizard = Kept(2)
             End Sub)

@@ -199,19 +199,4 @@ Public Class DocumentTests
         c(index) = value
         Return c
     End Function
-
-    Private Shared Function Chars(ByVal b As Byte(), ByVal start As Integer, ByVal count As Integer) As String
-        Return Text.Encoding.ASCII.GetString(b, start, count)
-    End Function
-
-    ''' <summary>Raises a control's own event method, as Windows Forms does for a user's input.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        c.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
-    ''' <summary>Removes a tab as its close button does once the close is agreed.</summary>
-    Private Shared Sub CloseTab(ByVal f As frm_main, ByVal tab As DockContainerItem)
-        f.MainBar.Items.Remove(tab)
-        tab.Control.Dispose()
-    End Sub
 End Class

@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports DevComponents.DotNetBar
 
 ''' <summary>
@@ -131,21 +130,6 @@ Public Class ExtrasTests
     Private Shared Function StartPage(ByVal f As frm_main) As mdi_startpage
         Return f.MainBar.Items.OfType(Of DockContainerItem)().First(Function(i) TypeOf i.Control Is mdi_startpage).Control
     End Function
-
-    Private Shared Function Chars(ByVal b As Byte(), ByVal start As Integer, ByVal count As Integer) As String
-        Return Text.Encoding.ASCII.GetString(b, start, count)
-    End Function
-
-    ''' <summary>Removes a tab as its close button does once the close is agreed.</summary>
-    Private Shared Sub CloseTab(ByVal f As frm_main, ByVal tab As DockContainerItem)
-        f.MainBar.Items.Remove(tab)
-        tab.Control.Dispose()
-    End Sub
-
-    ''' <summary>Raises a control's own event method, as Windows Forms does for a user's input.</summary>
-    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
 
     ''' <summary>Clicks the shown button with this text under parent.</summary>
     Private Shared Sub Tap(ByVal parent As Control, ByVal text As String)

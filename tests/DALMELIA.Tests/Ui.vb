@@ -67,6 +67,21 @@ Public Module Ui
         GetType(DevComponents.DotNetBar.BaseItem).GetMethod("RaiseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, Nothing)
     End Sub
 
+    ''' <summary>Raises a control's own event method, as Windows Forms does for a user's input.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>Removes a tab as its close button does once the close is agreed.</summary>
+    Public Sub CloseTab(ByVal f As frm_main, ByVal tab As DevComponents.DotNetBar.DockContainerItem)
+        f.MainBar.Items.Remove(tab)
+        tab.Control.Dispose()
+    End Sub
+
+    Public Function Chars(ByVal b As Byte(), ByVal start As Integer, ByVal count As Integer) As String
+        Return System.Text.Encoding.ASCII.GetString(b, start, count)
+    End Function
+
     ''' <summary>The program's main window, shown as My.Application shows it.</summary>
     Public Function MainForm() As frm_main
         Dim f As frm_main = Nothing
