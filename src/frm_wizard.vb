@@ -316,10 +316,10 @@ Public Class frm_wizard
         bytecount = 1216
         Bytedata = 0
         Bytedatatmp = 0
-        SYSCONFIG(99) = 170
-        SYSCONFIG(100) = 0
-        SYSCONFIG(101) = 0
-        SYSCONFIG(102) = 0
+        SYSCONFIG_tmp(99) = 170
+        SYSCONFIG_tmp(100) = 0
+        SYSCONFIG_tmp(101) = 0
+        SYSCONFIG_tmp(102) = 0
         ' 243 labels of 10 bytes each, in four blocks: 128 button names from 1216 to 2495, 76
         ' input labels from 2496, 30 fmpm labels from 3256, and 9 button labels from 3556 to 3645.
         ' Each table must hold exactly as many entries as its range of Bytedatatmp.

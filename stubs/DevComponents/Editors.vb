@@ -51,6 +51,12 @@ Namespace Editors
                 If value.A = 255 Then MyBase.BackColor = value
             End Set
         End Property
+        ' Mono leaves ChangingText set when an update keeps the same text, and then takes the
+        ' user's next edit for its own, so a first typed value was lost.
+        Protected Overrides Sub UpdateEditText()
+            MyBase.UpdateEditText()
+            ChangingText = False
+        End Sub
         ' Kept within MinValue..MaxValue.
         Public Shadows Property Value As Integer
             Get

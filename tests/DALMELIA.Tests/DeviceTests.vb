@@ -192,6 +192,25 @@ Public Class DeviceTests
         Run(Sub() Assert.False(c.AdvTree1.Nodes(1).Visible))               ' SYSCONFIG(69) = 0: one module
     End Sub
 
+    <Fact>
+    Public Sub TestPageSendsTheLcdTestEachTickAndLeavingItEndsTestMode()
+        Unlock()
+        Dim c As mdi_Config = Nothing
+        Run(Sub()
+                ' What frm_PW's test-password branch does once its check has passed.
+                F.SYSUNLOCKED = True : F.TESTUNLOCKED = True
+                Readcount = Readcount + 1
+                F.ReadAllData(False)
+                c = F.MainBar.SelectedDockContainerItem.Control
+                c.TabControl1.SelectedTabIndex = 10
+            End Sub)
+        Dim state = Function() If(File.Exists(Path.Combine(Folder, "testmode.txt")), File.ReadAllText(Path.Combine(Folder, "testmode.txt")), "")
+        WaitFor(Function() state().StartsWith("on lcd=") AndAlso state().EndsWith("requests=2" & vbLf))
+        Run(Sub() c.TabControl1.SelectedTabIndex = 0)
+        WaitFor(Function() state() = "off" & vbLf)
+        Run(Sub() F.TESTUNLOCKED = False)
+    End Sub
+
     Private Sub Put(ByVal name As String, ByVal text As String)
         File.WriteAllText(Path.Combine(Folder, name), text)
     End Sub

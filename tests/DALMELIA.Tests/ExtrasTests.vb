@@ -29,7 +29,7 @@ Public Class ExtrasTests
                 Dim c As mdi_Config = tab.Control
                 Dim b = c.SYSCONFIG
                 Assert.Equal("Wizard Install  ", Chars(b, 0, 16))
-                Assert.Equal(New Byte() {5, 0, 4, 6, 24, 2, 3, 138, 255}, {b(64), b(65), b(66), b(67), b(68), b(69), b(71), b(85), b(86)})
+                Assert.Equal(New Byte() {5, 0, 4, 6, 24, 2, 3, 138, 255, 170}, {b(64), b(65), b(66), b(67), b(68), b(69), b(71), b(85), b(86), b(99)})
                 Assert.Equal("Button 001Button 002", Chars(b, 1216, 20))
                 Assert.Equal("1 (FM 1)  2 (FM 2)  ", Chars(b, 2496, 20))
                 Assert.Equal("Evac      ", Chars(b, 3256, 10))
@@ -37,6 +37,21 @@ Public Class ExtrasTests
                 c.ButtonX1.PerformClick()
                 Assert.Equal("Wizard Install  ", c.txt_install.Text)
                 CloseTab(f, tab)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WizardTakesATypedInputTypeAndItsAddressLimitFollows()
+        MainForm()
+        Run(Sub()
+                Dim w = My.MyProject.Forms.frm_wizard
+                w.Show()
+                w.ButtonX2.PerformClick() : w.ButtonX2.PerformClick()
+                TypeInto(w.IntegerInput1, "2")
+                TypeInto(w.IntegerInput2, "60")                          ' above 12, the limit for input type 0
+                w.ButtonX2.PerformClick() : w.ButtonX2.PerformClick()
+                Assert.Equal({"2", "60"}, {w.LabelX17.Text, w.LabelX22.Text})
+                w.Close()
             End Sub)
     End Sub
 
@@ -130,6 +145,13 @@ Public Class ExtrasTests
     Private Shared Function StartPage(ByVal f As frm_main) As mdi_startpage
         Return f.MainBar.Items.OfType(Of DockContainerItem)().First(Function(i) TypeOf i.Control Is mdi_startpage).Control
     End Function
+
+    ''' <summary>Types the text into the box's own text box and leaves it: its value must then be that text.</summary>
+    Private Shared Sub TypeInto(ByVal box As DevComponents.Editors.IntegerInput, ByVal text As String)
+        box.Controls.OfType(Of TextBox)().Single().Text = text
+        ' Reading Value takes the typed text in, as leaving the box does.
+        Assert.Equal(CInt(text), box.Value)
+    End Sub
 
     ''' <summary>Clicks the shown button with this text under parent.</summary>
     Private Shared Sub Tap(ByVal parent As Control, ByVal text As String)
