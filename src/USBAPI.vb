@@ -76,9 +76,10 @@ Module USBAPI
         End If
         Exit Sub
 ' Only an exception, such as the DLL failing to load, reaches here; it shows a message box and
-' leaves bUSBError False.
+' sets bUSBError, as no device could be counted.
 get_error:
         MsgBox(Err.Number & " : " & Err.Description, vbCritical, "Error message")
+        bUSBError = True
     End Sub
 
     'Subroutine to open USB device
@@ -93,7 +94,8 @@ get_error:
         myInPipe = MPUSBOpen(0, vid_pid, in_pipe, MP_READ, 0)
         If (myOutPipe = INVALID_HANDLE_VALUE) Or (myInPipe = INVALID_HANDLE_VALUE) Then
             bUSBError = True
-            myOutPipe = INVALID_HANDLE_VALUE * -1 * (myInPipe = INVALID_HANDLE_VALUE)
+            ' The pipe that did open is closed, and both handles are left invalid.
+            CloseMPUSBDevice()
         Else
             bUsbConnected = True
         End If
@@ -163,7 +165,9 @@ get_error:
 
     'Subroutine to check problematic connection
     Public Sub CheckInvalidHandle()
-        If GetLastError() = ERROR_INVALID_HANDLE Then
+        ' The error that the runtime kept from the failed MPUSB call; a separate GetLastError call
+        ' could read a later one.
+        If Marshal.GetLastWin32Error() = ERROR_INVALID_HANDLE Then
             Call CloseMPUSBDevice()
         End If
     End Sub

@@ -309,8 +309,8 @@ Partial Public Class frm_main
         Dim b As Bar
         b = GetActiveBar()
         If b Is Nothing Then Exit Sub
-        If CType(b.SelectedDockContainerItem, BaseItem).Tag <> 1 Then Exit Sub
         If b.SelectedDockContainerItem Is Nothing Then Exit Sub
+        If CType(b.SelectedDockContainerItem, BaseItem).Tag <> 1 Then Exit Sub
 
         Dim x As mdi_Config
         x = CType(b.SelectedDockContainerItem.Control, mdi_Config)
@@ -454,6 +454,7 @@ nextconfig:
         End If
         Exit Sub
 ERR_:
+        FileClose(1)
         MsgBox("An error was detected upon saving configuration file..." & vbCrLf & vbCrLf & "Error code : " & Err.Number & vbCrLf & vbCrLf & "Error description : " & Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "BVRD file save error")
     End Sub
     ''' <summary>

@@ -35,7 +35,8 @@ Partial Public Class frm_main
     End Sub
     Public Sub loadfile(ByVal path As String)
         ' The USB timer is held off while the dialog and message boxes are open and turned back on
-        ' at the end whatever the result.
+        ' at the end whatever the result, also after an error such as a file that cannot be opened.
+        On Error GoTo loaderror
         tmr_USB.Enabled = False
 
         Dim i, j As Integer
@@ -110,9 +111,9 @@ Partial Public Class frm_main
                                 i = i * 256
                                 i = i + b(27)
                                 ' Bytes 26-27 must hold the file length minus 35, so the same
-                                ' 5154-byte file stores 5119 here. A mismatch shows the size error
-                                ' and nothing is loaded.
-                                If i = lngFileLength - 34 - 1 Then        ' file length minus 34 byte header
+                                ' 5154-byte file stores 5119 here. A mismatch, or less than 5120
+                                ' bytes after the header, shows the size error and nothing is loaded.
+                                If i = lngFileLength - 34 - 1 And lngFileLength - 34 >= 5120 Then        ' file length minus 34 byte header
                                     j = b(28)
                                     j = j * 256
                                     j = j + b(29)
@@ -145,8 +146,8 @@ Partial Public Class frm_main
                                             MainBar.Visible = True
                                             MainBar.SelectedDockContainerItem.Focus()
                                             ' Exactly 5120 bytes starting at offset 34 go into the
-                                            ' new window's SYSCONFIG, so the file must carry at
-                                            ' least that much after the header.
+                                            ' new window's SYSCONFIG; the size check above has
+                                            ' made sure the file carries that much.
                                             Array.Copy(b, 34, newMDIchild.SYSCONFIG, 0, 5120)
                                             updatedoctagfilename(selectedFilePath)
                                             CurrentFilename = selectedFilePath
@@ -196,6 +197,11 @@ Partial Public Class frm_main
                 MsgBox(MyRS.GetString("Z_LDfstruct"), MsgBoxStyle.Critical, Application.ProductName & " - " & MyRS.GetString("Z_LoadFile"))
             End If
         End If
+        tmr_USB.Enabled = True
+        Exit Sub
+loaderror:
+        FileClose(1)
+        MsgBox("An error was detected upon loading configuration file..." & vbCrLf & vbCrLf & "Error code : " & Err.Number & vbCrLf & vbCrLf & "Error description : " & Err.Description, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "BVRD file load error")
         tmr_USB.Enabled = True
     End Sub
 #End Region

@@ -236,6 +236,7 @@ Public Class frm_printfunckeys
         Exit Sub
 
 filesaveerror:
+        FileClose(1)
         MsgBox("An error was detected" & vbCrLf & vbCrLf & "Error code : " & Err.Number & vbCrLf & vbCrLf & "Error description : " & Err.Description, MsgBoxStyle.Critical, "BVRD file save error")
 
     End Sub

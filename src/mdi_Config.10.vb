@@ -402,14 +402,16 @@ Partial Public Class mdi_Config
         rxPacketsOK.Text = 0
     End Sub
     ''' <summary>
-    ''' SerialPort raises DataReceived on a worker thread, not the UI thread. Only one byte is read
-    ''' per event, even when more are waiting. Each byte is stored as its decimal value plus a
+    ''' SerialPort raises DataReceived on a worker thread, not the UI thread. Every byte waiting is
+    ''' read, as one event may stand for several. Each byte is stored as its decimal value plus a
     ''' space, so &amp;H41 followed by &amp;H0D becomes "65 13 ". RS485counter is cleared every time
     ''' data arrives.
     ''' </summary>
     Private Sub RS485_comms_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles RS485_comms.DataReceived
         RS485counter = 0
-        rxbuf = rxbuf & RS485_comms.ReadByte & " " 'read one byte
+        Do While RS485_comms.BytesToRead > 0
+            rxbuf = rxbuf & RS485_comms.ReadByte & " " 'read one byte
+        Loop
     End Sub
     ''' <summary>
     ''' Enter opens the typed port. Unlike choosing from the list, it leaves RS485timeout as it is.
@@ -424,7 +426,11 @@ Partial Public Class mdi_Config
             ' name while the port is open.
             RS485_comms.Close()
             RS485_comms.PortName = cmb_port.Text
-            RS485_comms.Open()
+            Try
+                RS485_comms.Open()
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Critical, Application.ProductName & " - " & MyRS.GetString("Z_ERRstr"))
+            End Try
         End If
     End Sub
     Private Sub cmb_port_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmb_port.SelectedIndexChanged
@@ -433,7 +439,11 @@ Partial Public Class mdi_Config
 
         RS485_comms.Close()
         RS485_comms.PortName = cmb_port.Text
-        RS485_comms.Open()
+        Try
+            RS485_comms.Open()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Application.ProductName & " - " & MyRS.GetString("Z_ERRstr"))
+        End Try
         RS485timeout.Enabled = True
     End Sub
     ''' <summary>

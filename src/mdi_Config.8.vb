@@ -273,7 +273,7 @@ Partial Public Class mdi_Config
     ''' selected in LV_Aux_Off. Channel numbers are 1-based and read from the second column.
     ''' </summary>
     Private Sub toggleauxchannel(ByVal setclr As Boolean)
-        Dim cic As Byte
+        Dim cic As Integer
         Dim Cnt As Long
         Dim x As Long
         Dim NewIP As String
@@ -281,7 +281,8 @@ Partial Public Class mdi_Config
         Dim outputcount As Byte
 
         If setclr = False Then
-            ' The count and the index are Bytes, so each list must hold no more than 255 items.
+            ' The count is a Byte, so each list must hold no more than 255 items. The index is an
+            ' Integer, so an empty list gives the limit -1 and the loop does not run.
             outputcount = LV_Aux.Items.Count
             For cic = 0 To outputcount - 1
                 If LV_Aux.Items(cic).Selected Then

@@ -1,6 +1,7 @@
 /* Stands in for the USB board behind mpusbapi_NET.dll (and kernel32's GetLastError); its state is kept as files in the folder named by DALMELIA_DEVICE. */
 #include <stdio.h>
 #include <stdlib.h>
+#include <errno.h>
 #include <string.h>
 #include <sys/stat.h>
 
@@ -25,7 +26,8 @@
 #define ERROR_INVALID_HANDLE 6
 #define ERROR_SEM_TIMEOUT 121
 
-static int last_error;
+/* Kept in errno, which the runtime saves after each call as the last error. */
+#define last_error errno
 static int out_open, in_open;
 static unsigned char reply[256];
 static int reply_ready;

@@ -194,22 +194,46 @@ Public Class DeviceTests
 
     <Fact>
     Public Sub TestPageSendsTheLcdTestEachTickAndLeavingItEndsTestMode()
-        Unlock()
-        Dim c As mdi_Config = Nothing
-        Run(Sub()
-                ' What frm_PW's test-password branch does once its check has passed.
-                F.SYSUNLOCKED = True : F.TESTUNLOCKED = True
-                Readcount = Readcount + 1
-                F.ReadAllData(False)
-                c = F.MainBar.SelectedDockContainerItem.Control
-                c.TabControl1.SelectedTabIndex = 10
-            End Sub)
+        Dim c = OpenTestPage()
         Dim state = Function() If(File.Exists(Path.Combine(Folder, "testmode.txt")), File.ReadAllText(Path.Combine(Folder, "testmode.txt")), "")
         WaitFor(Function() state().StartsWith("on lcd=") AndAlso state().EndsWith("requests=2" & vbLf))
         Run(Sub() c.TabControl1.SelectedTabIndex = 0)
         WaitFor(Function() state() = "off" & vbLf)
         Run(Sub() F.TESTUNLOCKED = False)
     End Sub
+
+    <Fact>
+    Public Sub RS485PortOnTheTestPageThatCannotBeOpenedIsReported()
+        Dim c = OpenTestPage()
+        Using a = Answer(DialogResult.OK)
+            Run(Sub()
+                    c.TabControl5.SelectedTabIndex = 1                      ' RS485 test
+                    c.cmb_port.Text = "COM99"
+                    Raise(c.cmb_port, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+                    Assert.Single(a.Seen)
+                    Assert.False(c.RS485_comms.IsOpen)
+                    c.TabControl1.SelectedTabIndex = 0
+                End Sub)
+        End Using
+        Run(Sub() F.TESTUNLOCKED = False)
+    End Sub
+
+    ''' <summary>
+    ''' Unlocks with the board's password, does what frm_PW's test-password branch does once its
+    ''' check has passed, and opens the test page of the tab that branch reads.
+    ''' </summary>
+    Private Function OpenTestPage() As mdi_Config
+        Unlock()
+        Dim c As mdi_Config = Nothing
+        Run(Sub()
+                F.SYSUNLOCKED = True : F.TESTUNLOCKED = True
+                Readcount = Readcount + 1
+                F.ReadAllData(False)
+                c = F.MainBar.SelectedDockContainerItem.Control
+                c.TabControl1.SelectedTabIndex = 10
+            End Sub)
+        Return c
+    End Function
 
     Private Sub Put(ByVal name As String, ByVal text As String)
         File.WriteAllText(Path.Combine(Folder, name), text)

@@ -62,10 +62,12 @@ Public Class DocumentTests
     Public Sub LoadRefusesEachBadFileWithItsOwnMessage()
         Dim f = MainForm()
         Dim good = GoodFile(New Byte(5119) {})
+        Dim cut = good.Take(134).ToArray()          ' a 100-byte payload whose header lengths agree with it
+        cut(24) = 0 : cut(25) = 133 : cut(26) = 0 : cut(27) = 99
         Dim cases = {("Z_LDvid", Change(good, 4, 31)), ("Z_LDpid", Change(good, 7, 86)),
                      ("Z_LDfsize", good.Concat({CByte(0)}).ToArray()), ("Z_LDsize", Change(good, 27, 1)),
                      ("Z_LDfstruct", Change(good, 0, 88)), ("Z_LDfstruct", good.Take(33).ToArray()),
-                     ("Z_LDdata", Change(good, 33, 88))}
+                     ("Z_LDdata", Change(good, 33, 88)), ("Z_LDsize", cut)}
         Dim tabs As Integer
         Run(Sub() tabs = f.MainBar.Items.Count)
         For Each c In cases
@@ -79,6 +81,20 @@ Public Class DocumentTests
                     End Sub)
             End Using
         Next
+    End Sub
+
+    <Fact>
+    Public Sub LoadOfAFileThatCannotBeOpenedSaysSoAndTheDeviceIsStillPolled()
+        Dim f = MainForm()
+        Dim file = Path.Combine(Dir, "locked.bbc")
+        IO.File.WriteAllBytes(file, GoodFile(New Byte(5119) {}))
+        Using lock As New FileStream(file, FileMode.Open, FileAccess.ReadWrite, FileShare.None), a = Answer(file, DialogResult.OK)
+            Run(Sub() Click(f.QBut_load))
+            Run(Sub()
+                    Assert.StartsWith("An error was detected upon loading", a.Seen.Single())
+                    Assert.True(f.tmr_USB.Enabled)
+                End Sub)
+        End Using
     End Sub
 
     <Fact>

@@ -124,6 +124,29 @@ Public Class ExtrasTests
     End Sub
 
     <Fact>
+    Public Sub AuxChannelDroppedOnTheOnListIsEnabledAndADropWithTheOtherListEmptyChangesNothing()
+        Dim f = MainForm()
+        Run(Sub()
+                Click(f.QBut_new)
+                Dim tab = f.MainBar.SelectedDockContainerItem
+                Dim c As mdi_Config = tab.Control
+                c.SYSCONFIG(65) = 2                                  ' a type whose aux lists can be changed
+                c.ButtonX4.PerformClick()
+                For Each row In {"9", "10", "11", "12"}              ' the channels a new configuration has on
+                    Drag(c.LV_Aux, row, c.LV_Aux_Off)
+                Next
+                Assert.Empty(c.LV_Aux.Items)
+                Assert.Equal(0, c.SYSCONFIG(75))
+                Drag(c.LV_Aux_Off, "1a", c.LV_Aux_Off)               ' dropped back on its own list
+                Assert.Equal(0, c.SYSCONFIG(73))
+                Drag(c.LV_Aux_Off, "1b", c.LV_Aux)
+                Assert.Equal(2, c.SYSCONFIG(73))
+                Assert.Equal("1b", c.LV_Aux.Items.Cast(Of ListViewItem)().Single().Text)
+                CloseTab(f, tab)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DynamicHelpListsThePageKeywordsAndOpensAClickedOne()
         Dim f = MainForm()
         Run(Sub() StartPage(f).ButtonX1.PerformClick())
