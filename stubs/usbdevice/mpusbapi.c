@@ -1,4 +1,4 @@
-/* Stands in for the USB board behind mpusbapi_NET.dll (and kernel32's GetLastError); its state is kept as files in the folder named by DALMELIA_DEVICE. */
+/* Stands in for the USB board behind mpusbapi_NET.dll; its state is kept as files in the folder named by DALMELIA_DEVICE. */
 #include <stdio.h>
 #include <stdlib.h>
 #include <errno.h>
@@ -237,9 +237,4 @@ int _MPUSBRead(int handle, unsigned char *data, int len, int *got, int ms)
     memcpy(data, reply, len);
     *got = len;
     return 1;
-}
-
-int GetLastError(void)
-{
-    return last_error;
 }
