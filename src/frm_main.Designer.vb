@@ -917,9 +917,9 @@ Partial Class frm_main
         Me.HelpProvider1.SetShowHelp(Me.TabControlPanel12, CType(resources.GetObject("TabControlPanel12.ShowHelp"), Boolean))
         Me.TabControlPanel12.Style.BackColor1.Color = System.Drawing.Color.FromArgb(CType(CType(253, Byte), Integer), CType(CType(253, Byte), Integer), CType(CType(254, Byte), Integer))
         Me.TabControlPanel12.Style.BackColor2.Color = System.Drawing.Color.FromArgb(CType(CType(157, Byte), Integer), CType(CType(188, Byte), Integer), CType(CType(227, Byte), Integer))
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
+        Me.InitializeMenusAndToolbars()
+        Me.InitializeRibbon()
+        Me.InitializeDockingAndStatusBar()
     End Sub
 
 End Class

@@ -3,10 +3,10 @@ Partial Public Class frm_main
   Implements Innovasys.Windows.Forms.DynamicHelp.IDynamicHelpContext
 
 
-#Region "Sub New"
+#Region " Windows Form Designer generated code "
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart2()
+    Private Sub InitializeMenusAndToolbars()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_main))
 
         '

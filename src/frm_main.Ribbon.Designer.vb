@@ -2,7 +2,7 @@ Partial Class frm_main
     Inherits DevComponents.DotNetBar.Office2007RibbonForm
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeRibbon()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_main))
         'ButtonItem56
         Me.ButtonItem56.Visible = False
