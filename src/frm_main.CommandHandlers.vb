@@ -179,7 +179,7 @@ Partial Public Class frm_main
 
     Public Sub writepassword()
         Dim index As Byte
-        Dim SERIALtmp As Byte
+        Dim pwpos As Byte
         Array.Clear(SEND_BUF, 0, 256)
         ' 0x82 is the read command 0x02 with the high bit set. The password goes into the same
         ' bytes 6 to 20 that getpassword reads.
@@ -187,13 +187,13 @@ Partial Public Class frm_main
         SEND_BUF(1) = &H0
         SEND_BUF(2) = &H10      ' NUM PW/MIC ID BYTES
 
-        SERIALtmp = 1
+        pwpos = 1
 
         ' Characters 1 to 15 of SYSPASSWORD go to bytes 6 to 20. The password must be at least 15
         ' characters long: past its end Mid$ returns "" and Asc("") raises an error.
-        Do While SERIALtmp < 16
-            SEND_BUF(SERIALtmp + 5) = Asc(Mid$(SYSPASSWORD, SERIALtmp, 1))
-            SERIALtmp += 1
+        Do While pwpos < 16
+            SEND_BUF(pwpos + 5) = Asc(Mid$(SYSPASSWORD, pwpos, 1))
+            pwpos += 1
         Loop
 
 

@@ -14,12 +14,12 @@ Partial Public Class frm_main
         Dim m As Byte
         Dim strtemp As String
         Dim k As Integer
-        Dim bar1 = GetActiveBar()
-        If bar1 Is Nothing Then Exit Sub
+        Dim activebar = GetActiveBar()
+        If activebar Is Nothing Then Exit Sub
         ' Tag 1 marks a config window. The CType below relies on this check, since casting any
         ' other control to mdi_Config throws InvalidCastException.
-        If bar1.SelectedDockContainerItem.Tag <> 1 Then Exit Sub 'Not a config window...
-        Dim tempform = CType(bar1.SelectedDockContainerItem.Control, mdi_Config)
+        If activebar.SelectedDockContainerItem.Tag <> 1 Then Exit Sub 'Not a config window...
+        Dim tempform = CType(activebar.SelectedDockContainerItem.Control, mdi_Config)
 
         'Get lookup table of current values in EEROM.
         If tempform.TabControl1.SelectedTabIndex = 9 Then

@@ -41,7 +41,7 @@ Partial Public Class frm_main
 
         Dim i, j As Integer
         Dim x As Long
-        Dim value2 As Long
+        Dim chksum As Long
         Dim a As String
         Dim y As String
         Dim selectedFilePath As String
@@ -117,20 +117,20 @@ Partial Public Class frm_main
                                     j = b(28)
                                     j = j * 256
                                     j = j + b(29)
-                                    value2 = 0
+                                    chksum = 0
                                     x = 34
                                     ' The checksum is the sum of every byte after the 34-byte
                                     ' header, kept to 16 bits, and it is compared with big-endian
                                     ' bytes 28-29. For example, a running sum of 70000 is masked
                                     ' to 4464 (0x1170).
                                     Do While x < FileLen(selectedFilePath)
-                                        value2 = value2 + b(x)
-                                        If value2 > 65535 Then
-                                            value2 = value2 And 65535
+                                        chksum = chksum + b(x)
+                                        If chksum > 65535 Then
+                                            chksum = chksum And 65535
                                         End If
                                         x = x + 1
                                     Loop
-                                    If value2 = j Then
+                                    If chksum = j Then
                                         a = Chr(b(30)) & Chr(b(31)) & Chr(b(32)) & Chr(b(33))
                                         If a = "DATA" Then
                                             Dim newMDIchild As New mdi_Config
@@ -157,7 +157,7 @@ Partial Public Class frm_main
                                         End If
                                     Else
                                         ' prompt user to continue loading
-                                        If MsgBox(MyRS.GetString("Z_LDchecksum") & vbCrLf & "Calculated = 0x" & Hex(value2) & ". Stored = 0x" & Hex(j) & ". Continue Loading anyway?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, Application.ProductName & " - " & MyRS.GetString("Z_LoadFile")) = MsgBoxResult.Yes Then
+                                        If MsgBox(MyRS.GetString("Z_LDchecksum") & vbCrLf & "Calculated = 0x" & Hex(chksum) & ". Stored = 0x" & Hex(j) & ". Continue Loading anyway?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical, Application.ProductName & " - " & MyRS.GetString("Z_LoadFile")) = MsgBoxResult.Yes Then
                                             a = Chr(b(30)) & Chr(b(31)) & Chr(b(32)) & Chr(b(33))
                                             If a = "DATA" Then
                                                 Dim newMDIchild As New mdi_Config
@@ -210,9 +210,9 @@ loaderror:
             b = 0
         End If
 
-        ' Any run-time error jumps to L1, which sets the interval and re-enables the timer, so a
-        ' failing USB call cuts the tick short but never stops polling.
-        On Error GoTo L1
+        ' Any run-time error jumps to restarttimer, which sets the interval and re-enables the
+        ' timer, so a failing USB call cuts the tick short but never stops polling.
+        On Error GoTo restarttimer
         ' The timer stays off for the whole tick so that slow USB calls or the dialogs shown below
         ' cannot start another tick part way through.
         tmr_USB.Enabled = False
@@ -542,14 +542,14 @@ loaderror:
                             ' The jump leaves the bar loop early and skips the counter step and
                             ' the test mode exit, so test mode stays on for as long as a window
                             ' shows the test page.
-                            GoTo L0
+                            GoTo updatelive
                         End If
                     End If
                 End If
             End If
         Next
         ' b cycles through 0, 1 and 2. This step is skipped while the test page is showing,
-        ' because the jump to L0 bypasses it.
+        ' because the jump to updatelive bypasses it.
         b = b + 1
         If b > 2 Then b = 0
 
@@ -560,11 +560,11 @@ loaderror:
             DisableTestMode()
         End If
 
-L0:
+updatelive:
 
         updaterealtimevalues()
 
-L1:
+restarttimer:
         ' The interval is set back to 500 ms on every path, including after an error.
         tmr_USB.Interval = 500 '500ms
         tmr_USB.Enabled = True

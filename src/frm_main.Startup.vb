@@ -216,10 +216,10 @@ Bailout:
   End Sub
 
   Private Sub frm_main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-    Dim regline As String
+    Dim helpxml As String
     Dim mainLMH As String
     Dim mainHMH As String
-    Dim htmldir As String
+    Dim chmfile As String
     Dim mainindex As String
     Dim helpbuild As String
     Dim mylocation As Point
@@ -237,7 +237,7 @@ Bailout:
     TestMode = False
     tabStrip1.MdiForm = Me
     mainindex = "BVRD8MH.chm"
-    regline = "DynamicHelp.xml"
+    helpxml = "DynamicHelp.xml"
     ' If this absolute build folder exists, help loads from it. Otherwise it loads from Help\Build
     ' and Help under the startup folder.
     If (Directory.Exists("C:\Users\Velvatra\Documents\PROJECT WORK\BVRD\USB software\DALMELIA Help (New)\Build\")) Then
@@ -249,12 +249,12 @@ Bailout:
     End If
     HTMLsource = helpbuild & "Default\"
     mainLMH = mainHMH & "DynamicHelp\"
-    htmldir = helpbuild & mainindex
-    mainHMH = mainHMH & regline
-    Me.HelpProvider1.HelpNamespace = htmldir
+    chmfile = helpbuild & mainindex
+    mainHMH = mainHMH & helpxml
+    Me.HelpProvider1.HelpNamespace = chmfile
     ' The arguments are the DynamicHelp.xml path, the .chm path and the DynamicHelp folder, in
     ' that order.
-    Me.DynamicHelpViewer1.Initialize(Me, mainHMH, htmldir, mainLMH)
+    Me.DynamicHelpViewer1.Initialize(Me, mainHMH, chmfile, mainLMH)
     DevComponents.DotNetBar.StyleManager.ChangeStyle(My.Settings.NewAppStyle, My.Settings.Theme_color)
     ' Check if the form is off the screen or hidden behind the taskbar and fix if it is
     If My.Settings.my_location.X < 0 Or My.Settings.my_location.Y < 0 Then

@@ -100,7 +100,7 @@ Partial Public Class mdi_Config
     Private Custom_SuperTT As New SuperTooltip
     Private BallInfo As New BalloonTip
 
-    Private Sub frm_main_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub mdi_Config_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RS485counter = 0
 
         ' These counters all start at 1, not 0, and are set before createNewFile runs.
@@ -294,7 +294,7 @@ Partial Public Class mdi_Config
         frm_main.updaterealtimevalues()
     End Sub
 
-    Private Sub frm_main_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub mdi_Config_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         ' Mono's Application.Exit raises this only after the main window has disposed the tab,
         ' when there is nothing left to save and a message box would hold the program open.

@@ -223,7 +223,7 @@ Partial Public Class mdi_Config
         Dim j As Byte
 
         For j = 1 To 9
-            Dim childNote As New DevComponents.AdvTree.Node
+            Dim childNode As New DevComponents.AdvTree.Node
             Dim i As Byte
             Dim temp As Integer
 
@@ -235,9 +235,9 @@ Partial Public Class mdi_Config
                 temp += 1
             Next i
 
-            childNote.Text = nodetext
-            childNote.Image = My.Resources._10
-            parent.Nodes.Add(childNote)
+            childNode.Text = nodetext
+            childNode.Image = My.Resources._10
+            parent.Nodes.Add(childNode)
         Next j
     End Sub
 

@@ -20,8 +20,8 @@ Partial Public Class mdi_Config
         Dim Dtrk As Integer
         Dim tmpDP1 As Long
         Dim Txtboxnum As Integer
-        Dim tmp1_string As String
-        Dim tmp3_string As String
+        Dim namestr As String
+        Dim itemlabel As String
         Dim faultval As Integer
 
         Select Case TabControl1.SelectedTabIndex
@@ -480,14 +480,14 @@ Partial Public Class mdi_Config
                 Txtboxnum = Inputnum - 1
                 Txtboxnum = Txtboxnum * 10
                 Txtboxnum = Txtboxnum + 2496
-                tmp1_string = ""
+                namestr = ""
 
                 For count = 1 To 10
-                    tmp1_string = tmp1_string & Chr(SYSCONFIG(Txtboxnum))
+                    namestr = namestr & Chr(SYSCONFIG(Txtboxnum))
                     Txtboxnum = Txtboxnum + 1
                 Next
 
-                LabelX60.Text = tmp1_string
+                LabelX60.Text = namestr
 
                 'update the button number associated to the input button setup
                 Txtboxnum = Inputnum - 1
@@ -511,14 +511,14 @@ Partial Public Class mdi_Config
                     Txtboxnum = Txtboxnum * 10
                     Txtboxnum = Txtboxnum + 2496
 
-                    tmp1_string = ""
+                    namestr = ""
 
                     For count = 1 To 10
-                        tmp1_string = tmp1_string & Chr(SYSCONFIG(Txtboxnum))
+                        namestr = namestr & Chr(SYSCONFIG(Txtboxnum))
                         Txtboxnum = Txtboxnum + 1
                     Next
 
-                    LabelX51.Text = tmp1_string
+                    LabelX51.Text = namestr
                 End If
 
                 'new code for DVA buttons
@@ -527,14 +527,14 @@ Partial Public Class mdi_Config
                 Txtboxnum = DVAnum - 1
                 Txtboxnum = Txtboxnum * 10
                 Txtboxnum = Txtboxnum + 3256
-                tmp1_string = ""
+                namestr = ""
 
                 For count = 1 To 10
-                    tmp1_string = tmp1_string & Chr(SYSCONFIG(Txtboxnum))
+                    namestr = namestr & Chr(SYSCONFIG(Txtboxnum))
                     Txtboxnum = Txtboxnum + 1
                 Next
 
-                LabelX59.Text = tmp1_string
+                LabelX59.Text = namestr
 
                 'update the button number associated to the input button setup
                 Txtboxnum = DVAnum + 79
@@ -556,14 +556,14 @@ Partial Public Class mdi_Config
                     Txtboxnum = Txtboxnum * 10
                     Txtboxnum = Txtboxnum + 3256
 
-                    tmp1_string = ""
+                    namestr = ""
 
                     For count = 1 To 10
-                        tmp1_string = tmp1_string & Chr(SYSCONFIG(Txtboxnum))
+                        namestr = namestr & Chr(SYSCONFIG(Txtboxnum))
                         Txtboxnum = Txtboxnum + 1
                     Next
 
-                    LabelX53.Text = tmp1_string
+                    LabelX53.Text = namestr
                 End If
 
                 ' The VA indications are refreshed only while their sub-tab is showing.
@@ -579,7 +579,7 @@ Partial Public Class mdi_Config
                 ' at 1216.
                 Txtboxnum = Zonestr
                 Label53.Text = MyRS.GetString("Z_ButtonStr") & " " & Txtboxnum
-                tmp1_string = "" 'clear variable
+                namestr = "" 'clear variable
                 Txtboxnum = 1216
 
                 For count = 1 To (Zonestr - 1)
@@ -587,11 +587,11 @@ Partial Public Class mdi_Config
                 Next
 
                 For count = 0 To 9
-                    tmp1_string = tmp1_string & Chr(SYSCONFIG(Txtboxnum))
+                    namestr = namestr & Chr(SYSCONFIG(Txtboxnum))
                     Txtboxnum = Txtboxnum + 1
                 Next
 
-                TextBox1.Text = tmp1_string
+                TextBox1.Text = namestr
 
                 ' Loading input names is offered only for hardware types 0 and 1.
                 If SYSCONFIG(65) < 2 Then
@@ -601,7 +601,7 @@ Partial Public Class mdi_Config
                 End If
 
                 Label55.Text = MyRS.GetString("Z_ChlStr") & " " & Inputstr 'update the button number
-                tmp1_string = "" 'clear variable
+                namestr = "" 'clear variable
                 ' Input button names are 10-byte records from 2496. The 128 zone records from 1216
                 ' end exactly here, and 76 input records end at 3256, where the DVA names begin.
                 Txtboxnum = 2496
@@ -611,17 +611,17 @@ Partial Public Class mdi_Config
                 Next
 
                 For count = 0 To 9
-                    tmp1_string = tmp1_string & Chr(SYSCONFIG(Txtboxnum))
+                    namestr = namestr & Chr(SYSCONFIG(Txtboxnum))
                     Txtboxnum = Txtboxnum + 1
                 Next
 
-                TextBox2.Text = tmp1_string
+                TextBox2.Text = namestr
 
                 'update the DVA channel
                 Txtboxnum = DVAstr
                 Label57.Text = MyRS.GetString("Z_DVAStr") & " " & Txtboxnum & " (" & MyRS.GetString("Z_Message") & " " & Txtboxnum & ")"
 
-                tmp1_string = "" 'clear variable
+                namestr = "" 'clear variable
                 Txtboxnum = 3256
 
                 For count = 1 To (DVAstr - 1)
@@ -629,11 +629,11 @@ Partial Public Class mdi_Config
                 Next
 
                 For count = 0 To 9
-                    tmp1_string = tmp1_string & Chr(SYSCONFIG(Txtboxnum))
+                    namestr = namestr & Chr(SYSCONFIG(Txtboxnum))
                     Txtboxnum = Txtboxnum + 1
                 Next
 
-                TextBox3.Text = tmp1_string
+                TextBox3.Text = namestr
 
 
                 'new code for fault descriptor names
@@ -661,7 +661,7 @@ Partial Public Class mdi_Config
                         Label59.Text = MyRS.GetString("Z_Faultstr_9")
                 End Select
 
-                tmp1_string = "" 'clear variable
+                namestr = "" 'clear variable
                 ' Fault names are 10-byte records from 3556. Nine of them end at 3645, just before
                 ' the group table at 3646.
                 Txtboxnum = 3556
@@ -671,11 +671,11 @@ Partial Public Class mdi_Config
                 Next
 
                 For count = 0 To 9
-                    tmp1_string = tmp1_string & Chr(SYSCONFIG(Txtboxnum))
+                    namestr = namestr & Chr(SYSCONFIG(Txtboxnum))
                     Txtboxnum = Txtboxnum + 1
                 Next
 
-                TextBox4.Text = tmp1_string
+                TextBox4.Text = namestr
 
 
             Case 4 'Auxiliary Configuration
@@ -694,47 +694,47 @@ Partial Public Class mdi_Config
                 lv_lngth = 1
 
                 For Txtboxnum = 1 To 76
-                    tmp3_string = Txtboxnum
+                    itemlabel = Txtboxnum
 
                     ' Channels 1 to 16 are shown as pairs: 1 becomes "1a", 2 becomes "1b", and 16
                     ' becomes "8b". From 17 up the label is the channel minus 8, so 17 shows "9"
                     ' and 76 shows "68".
-                    If Val(tmp3_string) < 17 Then
+                    If Val(itemlabel) < 17 Then
                         If Txtboxnum And 1 Then
                             'odd
-                            tmp3_string = Val(tmp3_string) + 1
-                            tmp3_string = Val(tmp3_string) / 2
-                            tmp3_string = tmp3_string & "a"
+                            itemlabel = Val(itemlabel) + 1
+                            itemlabel = Val(itemlabel) / 2
+                            itemlabel = itemlabel & "a"
                         Else
-                            tmp3_string = Val(tmp3_string) / 2
-                            tmp3_string = tmp3_string & "b"
+                            itemlabel = Val(itemlabel) / 2
+                            itemlabel = itemlabel & "b"
                         End If
                     Else
-                        tmp3_string = Val(tmp3_string) - 8
+                        itemlabel = Val(itemlabel) - 8
                     End If
 
                     ' lv_looper and Dtrk each hold the index of the next row in their own list.
                     ' Sub-items are attached by that index, so each counter must advance only in
                     ' the branch that added the row.
                     If SYSCONFIG(Dytxt) And lv_lngth Then
-                        LV_Aux.Items.Add(tmp3_string, 5)
+                        LV_Aux.Items.Add(itemlabel, 5)
                         LV_Aux.Items.Item(lv_looper).SubItems.Add(Txtboxnum) 'assign the channel number
                     Else
-                        LV_Aux_Off.Items.Add(tmp3_string, 4)
+                        LV_Aux_Off.Items.Add(itemlabel, 4)
                         LV_Aux_Off.Items.Item(Dtrk).SubItems.Add(Txtboxnum) 'assign the channel number
                     End If
 
                     'get the button name itself
-                    tmp1_string = ""
+                    namestr = ""
                     For count = 1 To 10
-                        tmp1_string = tmp1_string & Chr(SYSCONFIG(2496 + ((Txtboxnum - 1) * 10) + (count - 1)))
+                        namestr = namestr & Chr(SYSCONFIG(2496 + ((Txtboxnum - 1) * 10) + (count - 1)))
 
                     Next
 
                     ' This repeats the earlier test so that the name goes to the same list the row
                     ' was added to.
                     If SYSCONFIG(Dytxt) And lv_lngth Then
-                        LV_Aux.Items.Item(lv_looper).SubItems.Add(tmp1_string)
+                        LV_Aux.Items.Item(lv_looper).SubItems.Add(namestr)
 
                         ' On hardware types 0 and 1, channels 17 to 20 also get a column naming
                         ' the matching physical inputs on both unit types.
@@ -751,7 +751,7 @@ Partial Public Class mdi_Config
                         End If
                         lv_looper = lv_looper + 1
                     Else 'off
-                        LV_Aux_Off.Items.Item(Dtrk).SubItems.Add(tmp1_string)
+                        LV_Aux_Off.Items.Item(Dtrk).SubItems.Add(namestr)
                         Dtrk = Dtrk + 1
                     End If
 
@@ -858,11 +858,11 @@ Partial Public Class mdi_Config
 
                     'check all the bits in the ACO bit mask
                     For count = 1 To 60
-                        tmp1_string = "Output " & count
+                        namestr = "Output " & count
                         If SYSCONFIG(Txtboxnum) And lv_lngth Then
-                            LV_aco.Items.Add(tmp1_string, 5)
+                            LV_aco.Items.Add(namestr, 5)
                         Else
-                            LV_aco_Off.Items.Add(tmp1_string, 4)
+                            LV_aco_Off.Items.Add(namestr, 4)
                         End If
 
                         lv_lngth = lv_lngth * 2
@@ -887,11 +887,11 @@ Partial Public Class mdi_Config
 
                 'check all the bits in the VOL bit mask
                 For count = 1 To 60
-                    tmp1_string = "Output " & count
+                    namestr = "Output " & count
                     If SYSCONFIG(Txtboxnum) And lv_lngth Then
-                        LV_vol.Items.Add(tmp1_string, 5)
+                        LV_vol.Items.Add(namestr, 5)
                     Else
-                        LV_vol_Off.Items.Add(tmp1_string, 4)
+                        LV_vol_Off.Items.Add(namestr, 4)
                     End If
 
                     lv_lngth = lv_lngth * 2
@@ -926,23 +926,23 @@ Partial Public Class mdi_Config
                 ' Button names here are indexed by the loop count from 1216, independent of the
                 ' byte being tested for membership.
                 For count = 0 To 127
-                    tmp3_string = count + 1
+                    itemlabel = count + 1
                     If SYSCONFIG(Txtboxnum) And lv_lngth Then
-                        LV_Grp.Items.Add(tmp3_string, 5)
+                        LV_Grp.Items.Add(itemlabel, 5)
                     Else
-                        LV_Grp_Off.Items.Add(tmp3_string, 4)
+                        LV_Grp_Off.Items.Add(itemlabel, 4)
                     End If
                     'get the button name
-                    tmp1_string = ""
+                    namestr = ""
                     For count2 = 0 To 9 '10 characters stored in rom
-                        tmp1_string = tmp1_string & Chr(SYSCONFIG(1216 + ((count * 10) + count2)))
+                        namestr = namestr & Chr(SYSCONFIG(1216 + ((count * 10) + count2)))
                     Next
                     'add name to list
                     If SYSCONFIG(Txtboxnum) And lv_lngth Then
-                        LV_Grp.Items.Item(lv_looper).SubItems.Add(tmp1_string)
+                        LV_Grp.Items.Item(lv_looper).SubItems.Add(namestr)
                         lv_looper = lv_looper + 1 'inc counter
                     Else 'off
-                        LV_Grp_Off.Items.Item(Dtrk).SubItems.Add(tmp1_string)
+                        LV_Grp_Off.Items.Item(Dtrk).SubItems.Add(namestr)
                         Dtrk = Dtrk + 1 'inc counter
                     End If
 

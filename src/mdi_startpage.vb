@@ -44,13 +44,13 @@ Public Class mdi_startpage
     Private Sub ButtonX6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX6.Click
         ' Any error, such as the selected item's control not being an mdi_Config, ends the handler
         ' without a message and skips the tab selection.
-        On Error GoTo L0
+        On Error GoTo Bailout
         Readcount += 1
         frm_main.ReadAllData(False)
-        Dim mainform As mdi_Config = frm_main.MainBar.SelectedDockContainerItem.Control
-        mainform.TabControl1.SelectedTabIndex = 9
-        mainform.TabControl3.SelectedTabIndex = 0
-L0:
+        Dim doc As mdi_Config = frm_main.MainBar.SelectedDockContainerItem.Control
+        doc.TabControl1.SelectedTabIndex = 9
+        doc.TabControl3.SelectedTabIndex = 0
+Bailout:
     End Sub
 
     Private Sub mdi_startpage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
