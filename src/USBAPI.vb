@@ -71,7 +71,7 @@ Module USBAPI
         bUSBError = False
         iCount = MPUSBGetDeviceCount(vid_pid)
         ' A zero count flags an error but leaves bUsbConnected unchanged.
-        If iCount = 0 Then
+        If iCount = MPUSB_FAIL Then
             bUSBError = True
         End If
         Exit Sub
@@ -86,8 +86,6 @@ get_error:
     'After opening USB device, two handles are created, one for input and one for output
     'We need to retain both handles for error checking
     Public Sub OpenMPUSBDevice()
-        Dim iInstance As Int32
-        iInstance = -1
         ' Both pipes name the same endpoint; the MP_WRITE or MP_READ direction is what makes one
         ' the OUT handle and the other the IN handle.
         myOutPipe = MPUSBOpen(0, vid_pid, out_pipe, MP_WRITE, 0)

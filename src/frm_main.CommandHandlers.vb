@@ -178,7 +178,6 @@ Partial Public Class frm_main
     End Sub
 
     Public Sub writepassword()
-        Dim index As Byte
         Dim pwpos As Byte
         Array.Clear(SEND_BUF, 0, 256)
         ' 0x82 is the read command 0x02 with the high bit set. The password goes into the same
@@ -605,7 +604,6 @@ Partial Public Class frm_main
     End Sub
 
     Private Sub DotNetBarManager1_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles DotNetBarManager1.GotFocus
-        Dim check As String = sender.ToString
     End Sub
 
     Private Sub DotNetBarManager1_ItemClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DotNetBarManager1.ItemClick

@@ -79,7 +79,7 @@ Partial Public Class frm_main
 
             ' Reply bytes 6 to 28 fill SWS_status(0) to SWS_status(22), so SWS_status needs at
             ' least 23 elements.
-            For index = 6 To (28)
+            For index = 6 To 28
 
                 SWS_status(index - 6) = RECEIVE_BUF(index)
             Next

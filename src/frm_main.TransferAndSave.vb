@@ -176,7 +176,7 @@ Partial Public Class frm_main
             b = DotNetBarManager1.Bars(n - 1)
             If b Is Nothing Then Exit Sub
             With b
-                q = (.Items).Count
+                q = .Items.Count
                 Do While q > 0
                     .SelectedDockTab = q - 1
                     ' -1 means the tab could not be selected, which ends this bar. Non-document
@@ -185,7 +185,7 @@ Partial Public Class frm_main
                         q = 0
                     Else
                         If .DockSide = eDockSide.Document Then
-                            With CType(.SelectedDockContainerItem, BaseItem)
+                            With .SelectedDockContainerItem
                                 If .Tag Is Nothing Then
                                 ' Tag 1 marks tabs holding configuration data, as set by
                                 ' ReadAllData. Each such tab gets its own save prompt.
@@ -213,7 +213,6 @@ Partial Public Class frm_main
         tmp.screenupdate()
     End Sub
     Private Sub USB_open()
-        Dim Balle As New Balloon
         On Error Resume Next
         USBAPI.OpenMPUSBDevice()
         ' Errors from OpenMPUSBDevice are skipped, so success is judged by the pipe handles, where
@@ -229,7 +228,6 @@ Partial Public Class frm_main
         ButtonItem12.Enabled = True ' Custom tooltip
     End Sub
     Private Sub USB_close()
-        Dim Balle As New Balloon
         On Error Resume Next
         ' Test mode is turned off while the device is still open, before CloseMPUSBDevice.
         DisableTestMode()
@@ -294,11 +292,10 @@ Partial Public Class frm_main
         Array.Copy(SYSCONFIG_tmp, 0, xn.SYSCONFIG, 0, &H1400)
         CurrentFilename = "" ' Reset filename
         If prompt = True Then
-            ' Auto_read 0 or 1 asks whether to save, while 2 skips the question. 6 is the Yes
-            ' reply.
+            ' Auto_read 0 or 1 asks whether to save, while 2 skips the question.
             If My.Settings.Auto_read < 2 Then ' Determine if save prompt has to be displayed
                 reply = MsgBox(MyRS.GetString("Z_Downloadsave"), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Application.ProductName & " - " & MyRS.GetString("Z_DataReadStr"))
-                If reply = 6 Then savefile() ' Save data eventually
+                If reply = MsgBoxResult.Yes Then savefile() ' Save data eventually
             End If
         End If
 
@@ -310,12 +307,12 @@ Partial Public Class frm_main
         b = GetActiveBar()
         If b Is Nothing Then Exit Sub
         If b.SelectedDockContainerItem Is Nothing Then Exit Sub
-        If CType(b.SelectedDockContainerItem, BaseItem).Tag <> 1 Then Exit Sub
+        If b.SelectedDockContainerItem.Tag <> 1 Then Exit Sub
 
         Dim x As mdi_Config
         x = CType(b.SelectedDockContainerItem.Control, mdi_Config)
         reply = MsgBox(MyRS.GetString("Z_Uploadprompt"), MsgBoxStyle.YesNo + MsgBoxStyle.Exclamation, Application.ProductName & " - " & MyRS.GetString("Z_DataWriteStr"))
-        If reply = 6 Then
+        If reply = MsgBoxResult.Yes Then
             QBut_read.Enabled = False : QBut_write.Enabled = False ' Disable read & write
 nextconfig:
             ' The tab data is copied into SYSCONFIG_wrt so Verify compares against exactly what
@@ -367,7 +364,7 @@ nextconfig:
                 USBprogbar.Value = 0 : Custom_SuperTT.HideTooltip() : tmr_USB.Enabled = True
             Else ' Verify failed, display warning
                 reply = MsgBox(MyRS.GetString("Z_Verifyfailprompt"), MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, Application.ProductName & " - " & MyRS.GetString("Z_ERRstr"))
-                If reply = 6 Then
+                If reply = MsgBoxResult.Yes Then
                     GoTo nextconfig
                 Else
                     screenupdate()
@@ -419,7 +416,7 @@ nextconfig:
         On Error GoTo ERR_
         b = GetActiveBar()
         ' Only tabs tagged 1 are saved; any other tag returns without a message.
-        If CType(b.SelectedDockContainerItem, BaseItem).Tag <> 1 Then Exit Sub
+        If b.SelectedDockContainerItem.Tag <> 1 Then Exit Sub
         SaveFileDialog1.Title = MyRS.GetString("Z_SaveFile") ' "Save file"
         SaveFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\RenroRa\" & Application.ProductName ' Directory
         SaveFileDialog1.CheckPathExists = True : SaveFileDialog1.OverwritePrompt = True
@@ -475,7 +472,7 @@ ERR_:
             Loop
             fstart = fstart + 1
             tstr = Mid(filename, fstart + 1, tlen - fstart)
-            CType(b.SelectedDockContainerItem, BaseItem).Text = tstr & " - " & b.Items.Count
+            b.SelectedDockContainerItem.Text = tstr & " - " & b.Items.Count
         End If
     End Sub
 #End Region

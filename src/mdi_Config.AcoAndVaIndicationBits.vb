@@ -187,7 +187,7 @@ Partial Public Class mdi_Config
         ' if active units same as accounted for do nothing
         ' if new unit have been added (all unconfigured units, add extra inserted ACO values in tab
         iii = sysconfig(69)
-        count = CInt(IntIp_MAXBVR.Value)
+        count = IntIp_MAXBVR.Value
         unititer = 0
         If iii = count Then Exit Sub
 
@@ -318,393 +318,393 @@ Partial Public Class mdi_Config
         ' Clearing the bit first and then setting it only when Checked makes the handler
         ' repeatable: the same state always gives the same byte, unlike a toggle. An Indeterminate
         ' box counts as unchecked. CheckBoxX20 to CheckBoxX27 map to bits 0 to 7 of byte 95.
-        SYSCONFIG(95) = CInt(SYSCONFIG(95)) And &HFE  ' mask out the bit change
+        SYSCONFIG(95) = SYSCONFIG(95) And &HFE  ' mask out the bit change
         If CheckBoxX20.CheckState = CheckState.Checked Then
-            SYSCONFIG(95) = CInt(SYSCONFIG(95)) Or 1
+            SYSCONFIG(95) = SYSCONFIG(95) Or 1
         End If
     End Sub
 
     Private Sub CheckBoxX21_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX21.CheckedChanged
-        SYSCONFIG(95) = CInt(SYSCONFIG(95)) And &HFD  ' mask out the bit change
+        SYSCONFIG(95) = SYSCONFIG(95) And &HFD  ' mask out the bit change
         If CheckBoxX21.CheckState = CheckState.Checked Then
-            SYSCONFIG(95) = CInt(SYSCONFIG(95)) Or 2
+            SYSCONFIG(95) = SYSCONFIG(95) Or 2
         End If
     End Sub
 
     Private Sub CheckBoxX22_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX22.CheckedChanged
-        SYSCONFIG(95) = CInt(SYSCONFIG(95)) And &HFB  ' mask out the bit change
+        SYSCONFIG(95) = SYSCONFIG(95) And &HFB  ' mask out the bit change
         If CheckBoxX22.CheckState = CheckState.Checked Then
-            SYSCONFIG(95) = CInt(SYSCONFIG(95)) Or 4
+            SYSCONFIG(95) = SYSCONFIG(95) Or 4
         End If
     End Sub
 
     Private Sub CheckBoxX23_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX23.CheckedChanged
-        SYSCONFIG(95) = CInt(SYSCONFIG(95)) And &HF7  ' mask out the bit change
+        SYSCONFIG(95) = SYSCONFIG(95) And &HF7  ' mask out the bit change
         If CheckBoxX23.CheckState = CheckState.Checked Then
-            SYSCONFIG(95) = CInt(SYSCONFIG(95)) Or 8
+            SYSCONFIG(95) = SYSCONFIG(95) Or 8
         End If
 
     End Sub
 
     Private Sub CheckBoxX24_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX24.CheckedChanged
-        SYSCONFIG(95) = CInt(SYSCONFIG(95)) And &HEF  ' mask out the bit change
+        SYSCONFIG(95) = SYSCONFIG(95) And &HEF  ' mask out the bit change
 
         If CheckBoxX24.CheckState = CheckState.Checked Then
-            SYSCONFIG(95) = CInt(SYSCONFIG(95)) Or &H10
+            SYSCONFIG(95) = SYSCONFIG(95) Or &H10
         End If
 
     End Sub
 
     Private Sub CheckBoxX25_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX25.CheckedChanged
-        SYSCONFIG(95) = CInt(SYSCONFIG(95)) And &HDF  ' mask out the bit change
+        SYSCONFIG(95) = SYSCONFIG(95) And &HDF  ' mask out the bit change
         If CheckBoxX25.CheckState = CheckState.Checked Then
-            SYSCONFIG(95) = CInt(SYSCONFIG(95)) Or &H20
+            SYSCONFIG(95) = SYSCONFIG(95) Or &H20
         End If
     End Sub
 
     Private Sub CheckBoxX26_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX26.CheckedChanged
-        SYSCONFIG(95) = CInt(SYSCONFIG(95)) And &HBF  ' mask out the bit change
+        SYSCONFIG(95) = SYSCONFIG(95) And &HBF  ' mask out the bit change
         If CheckBoxX26.CheckState = CheckState.Checked Then
-            SYSCONFIG(95) = CInt(SYSCONFIG(95)) Or &H40
+            SYSCONFIG(95) = SYSCONFIG(95) Or &H40
         End If
     End Sub
 
     Private Sub CheckBoxX27_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX27.CheckedChanged
-        SYSCONFIG(95) = CInt(SYSCONFIG(95)) And &H7F  ' mask out the bit change
+        SYSCONFIG(95) = SYSCONFIG(95) And &H7F  ' mask out the bit change
         If CheckBoxX27.CheckState = CheckState.Checked Then
-            SYSCONFIG(95) = CInt(SYSCONFIG(95)) Or &H80
+            SYSCONFIG(95) = SYSCONFIG(95) Or &H80
         End If
     End Sub
 
     Private Sub CheckBoxX28_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX28.CheckedChanged
         ' CheckBoxX28 to CheckBoxX35 map to bits 0 to 7 of byte 96, using the same clear-then-set
         ' rule.
-        SYSCONFIG(96) = CInt(SYSCONFIG(96)) And &HFE  ' mask out the bit change
+        SYSCONFIG(96) = SYSCONFIG(96) And &HFE  ' mask out the bit change
         If CheckBoxX28.CheckState = CheckState.Checked Then
-            SYSCONFIG(96) = CInt(SYSCONFIG(96)) Or 1
+            SYSCONFIG(96) = SYSCONFIG(96) Or 1
         End If
     End Sub
 
     Private Sub CheckBoxX29_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX29.CheckedChanged
-        SYSCONFIG(96) = CInt(SYSCONFIG(96)) And &HFD  ' mask out the bit change
+        SYSCONFIG(96) = SYSCONFIG(96) And &HFD  ' mask out the bit change
         If CheckBoxX29.CheckState = CheckState.Checked Then
-            SYSCONFIG(96) = CInt(SYSCONFIG(96)) Or 2
+            SYSCONFIG(96) = SYSCONFIG(96) Or 2
         End If
     End Sub
 
     Private Sub CheckBoxX30_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX30.CheckedChanged
-        SYSCONFIG(96) = CInt(SYSCONFIG(96)) And &HFB  ' mask out the bit change
+        SYSCONFIG(96) = SYSCONFIG(96) And &HFB  ' mask out the bit change
         If CheckBoxX30.CheckState = CheckState.Checked Then
-            SYSCONFIG(96) = CInt(SYSCONFIG(96)) Or 4
+            SYSCONFIG(96) = SYSCONFIG(96) Or 4
         End If
     End Sub
 
     Private Sub CheckBoxX31_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX31.CheckedChanged
-        SYSCONFIG(96) = CInt(SYSCONFIG(96)) And &HF7  ' mask out the bit change
+        SYSCONFIG(96) = SYSCONFIG(96) And &HF7  ' mask out the bit change
         If CheckBoxX31.CheckState = CheckState.Checked Then
-            SYSCONFIG(96) = CInt(SYSCONFIG(96)) Or 8
+            SYSCONFIG(96) = SYSCONFIG(96) Or 8
         End If
     End Sub
 
     Private Sub CheckBoxX32_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX32.CheckedChanged
-        SYSCONFIG(96) = CInt(SYSCONFIG(96)) And &HEF  ' mask out the bit change
+        SYSCONFIG(96) = SYSCONFIG(96) And &HEF  ' mask out the bit change
         If CheckBoxX32.CheckState = CheckState.Checked Then
-            SYSCONFIG(96) = CInt(SYSCONFIG(96)) Or &H10
+            SYSCONFIG(96) = SYSCONFIG(96) Or &H10
         End If
     End Sub
 
     Private Sub CheckBoxX33_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX33.CheckedChanged
-        SYSCONFIG(96) = CInt(SYSCONFIG(96)) And &HDF  ' mask out the bit change
+        SYSCONFIG(96) = SYSCONFIG(96) And &HDF  ' mask out the bit change
         If CheckBoxX33.CheckState = CheckState.Checked Then
-            SYSCONFIG(96) = CInt(SYSCONFIG(96)) Or &H20
+            SYSCONFIG(96) = SYSCONFIG(96) Or &H20
         End If
     End Sub
 
     Private Sub CheckBoxX34_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX34.CheckedChanged
-        SYSCONFIG(96) = CInt(SYSCONFIG(96)) And &HBF  ' mask out the bit change
+        SYSCONFIG(96) = SYSCONFIG(96) And &HBF  ' mask out the bit change
         If CheckBoxX34.CheckState = CheckState.Checked Then
-            SYSCONFIG(96) = CInt(SYSCONFIG(96)) Or &H40
+            SYSCONFIG(96) = SYSCONFIG(96) Or &H40
         End If
     End Sub
 
     Private Sub CheckBoxX35_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX35.CheckedChanged
-        SYSCONFIG(96) = CInt(SYSCONFIG(96)) And &H7F  ' mask out the bit change
+        SYSCONFIG(96) = SYSCONFIG(96) And &H7F  ' mask out the bit change
         If CheckBoxX35.CheckState = CheckState.Checked Then
-            SYSCONFIG(96) = CInt(SYSCONFIG(96)) Or &H80
+            SYSCONFIG(96) = SYSCONFIG(96) Or &H80
         End If
     End Sub
     Private Sub CheckBoxX36_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX36.CheckedChanged
         ' CheckBoxX36 to CheckBoxX43 map to bits 0 to 7 of byte 97.
-        SYSCONFIG(97) = CInt(SYSCONFIG(97)) And &HFE  ' mask out the bit change
+        SYSCONFIG(97) = SYSCONFIG(97) And &HFE  ' mask out the bit change
         If CheckBoxX36.CheckState = CheckState.Checked Then
-            SYSCONFIG(97) = CInt(SYSCONFIG(97)) Or 1
+            SYSCONFIG(97) = SYSCONFIG(97) Or 1
         End If
     End Sub
 
     Private Sub CheckBoxX37_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX37.CheckedChanged
-        SYSCONFIG(97) = CInt(SYSCONFIG(97)) And &HFD  ' mask out the bit change
+        SYSCONFIG(97) = SYSCONFIG(97) And &HFD  ' mask out the bit change
         If CheckBoxX37.CheckState = CheckState.Checked Then
-            SYSCONFIG(97) = CInt(SYSCONFIG(97)) Or 2
+            SYSCONFIG(97) = SYSCONFIG(97) Or 2
         End If
     End Sub
 
     Private Sub CheckBoxX38_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX38.CheckedChanged
-        SYSCONFIG(97) = CInt(SYSCONFIG(97)) And &HFB  ' mask out the bit change
+        SYSCONFIG(97) = SYSCONFIG(97) And &HFB  ' mask out the bit change
         If CheckBoxX38.CheckState = CheckState.Checked Then
-            SYSCONFIG(97) = CInt(SYSCONFIG(97)) Or 4
+            SYSCONFIG(97) = SYSCONFIG(97) Or 4
         End If
     End Sub
 
     Private Sub CheckBoxX39_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX39.CheckedChanged
-        SYSCONFIG(97) = CInt(SYSCONFIG(97)) And &HF7  ' mask out the bit change
+        SYSCONFIG(97) = SYSCONFIG(97) And &HF7  ' mask out the bit change
         If CheckBoxX39.CheckState = CheckState.Checked Then
-            SYSCONFIG(97) = CInt(SYSCONFIG(97)) Or 8
+            SYSCONFIG(97) = SYSCONFIG(97) Or 8
         End If
 
     End Sub
 
     Private Sub CheckBoxX40_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX40.CheckedChanged
-        SYSCONFIG(97) = CInt(SYSCONFIG(97)) And &HEF  ' mask out the bit change
+        SYSCONFIG(97) = SYSCONFIG(97) And &HEF  ' mask out the bit change
         If CheckBoxX40.CheckState = CheckState.Checked Then
-            SYSCONFIG(97) = CInt(SYSCONFIG(97)) Or &H10
+            SYSCONFIG(97) = SYSCONFIG(97) Or &H10
         End If
     End Sub
 
     Private Sub CheckBoxX41_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX41.CheckedChanged
-        SYSCONFIG(97) = CInt(SYSCONFIG(97)) And &HDF  ' mask out the bit change
+        SYSCONFIG(97) = SYSCONFIG(97) And &HDF  ' mask out the bit change
         If CheckBoxX41.CheckState = CheckState.Checked Then
-            SYSCONFIG(97) = CInt(SYSCONFIG(97)) Or &H20
+            SYSCONFIG(97) = SYSCONFIG(97) Or &H20
         End If
     End Sub
 
     Private Sub CheckBoxX42_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX42.CheckedChanged
-        SYSCONFIG(97) = CInt(SYSCONFIG(97)) And &HBF  ' mask out the bit change
+        SYSCONFIG(97) = SYSCONFIG(97) And &HBF  ' mask out the bit change
         If CheckBoxX42.CheckState = CheckState.Checked Then
-            SYSCONFIG(97) = CInt(SYSCONFIG(97)) Or &H40
+            SYSCONFIG(97) = SYSCONFIG(97) Or &H40
         End If
     End Sub
 
     Private Sub CheckBoxX43_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX43.CheckedChanged
-        SYSCONFIG(97) = CInt(SYSCONFIG(97)) And &H7F  ' mask out the bit change
+        SYSCONFIG(97) = SYSCONFIG(97) And &H7F  ' mask out the bit change
         If CheckBoxX43.CheckState = CheckState.Checked Then
-            SYSCONFIG(97) = CInt(SYSCONFIG(97)) Or &H80
+            SYSCONFIG(97) = SYSCONFIG(97) Or &H80
         End If
     End Sub
 
     Private Sub CheckBoxX44_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX44.CheckedChanged
         ' CheckBoxX44 to CheckBoxX49 map to bits 0 to 5 of byte 98. Bits 6 and 7 are left
         ' untouched here.
-        SYSCONFIG(98) = CInt(SYSCONFIG(98)) And &HFE  ' mask out the bit change
+        SYSCONFIG(98) = SYSCONFIG(98) And &HFE  ' mask out the bit change
         If CheckBoxX44.CheckState = CheckState.Checked Then
-            SYSCONFIG(98) = CInt(SYSCONFIG(98)) Or 1
+            SYSCONFIG(98) = SYSCONFIG(98) Or 1
         End If
     End Sub
 
     Private Sub CheckBoxX45_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX45.CheckedChanged
-        SYSCONFIG(98) = CInt(SYSCONFIG(98)) And &HFD  ' mask out the bit change
+        SYSCONFIG(98) = SYSCONFIG(98) And &HFD  ' mask out the bit change
         If CheckBoxX45.CheckState = CheckState.Checked Then
-            SYSCONFIG(98) = CInt(SYSCONFIG(98)) Or 2
+            SYSCONFIG(98) = SYSCONFIG(98) Or 2
         End If
     End Sub
 
     Private Sub CheckBoxX46_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX46.CheckedChanged
-        SYSCONFIG(98) = CInt(SYSCONFIG(98)) And &HFB  ' mask out the bit change
+        SYSCONFIG(98) = SYSCONFIG(98) And &HFB  ' mask out the bit change
         If CheckBoxX46.CheckState = CheckState.Checked Then
-            SYSCONFIG(98) = CInt(SYSCONFIG(98)) Or 4
+            SYSCONFIG(98) = SYSCONFIG(98) Or 4
         End If
     End Sub
 
     Private Sub CheckBoxX47_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX47.CheckedChanged
-        SYSCONFIG(98) = CInt(SYSCONFIG(98)) And &HF7  ' mask out the bit change
+        SYSCONFIG(98) = SYSCONFIG(98) And &HF7  ' mask out the bit change
         If CheckBoxX47.CheckState = CheckState.Checked Then
-            SYSCONFIG(98) = CInt(SYSCONFIG(98)) Or 8
+            SYSCONFIG(98) = SYSCONFIG(98) Or 8
         End If
     End Sub
 
     Private Sub CheckBoxX48_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX48.CheckedChanged
-        SYSCONFIG(98) = CInt(SYSCONFIG(98)) And &HEF  ' mask out the bit change
+        SYSCONFIG(98) = SYSCONFIG(98) And &HEF  ' mask out the bit change
         If CheckBoxX48.CheckState = CheckState.Checked Then
-            SYSCONFIG(98) = CInt(SYSCONFIG(98)) Or &H10
+            SYSCONFIG(98) = SYSCONFIG(98) Or &H10
         End If
     End Sub
 
     Private Sub CheckBoxX49_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX49.CheckedChanged
-        SYSCONFIG(98) = CInt(SYSCONFIG(98)) And &HDF  ' mask out the bit change
+        SYSCONFIG(98) = SYSCONFIG(98) And &HDF  ' mask out the bit change
         If CheckBoxX49.CheckState = CheckState.Checked Then
-            SYSCONFIG(98) = CInt(SYSCONFIG(98)) Or &H20
+            SYSCONFIG(98) = SYSCONFIG(98) Or &H20
         End If
     End Sub
 
     Private Sub CheckBoxX50_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX50.CheckedChanged
         ' CheckBoxX50 to CheckBoxX57 map to bits 0 to 7 of byte 91.
-        SYSCONFIG(91) = CInt(SYSCONFIG(91)) And &HFE  ' mask out the bit change
+        SYSCONFIG(91) = SYSCONFIG(91) And &HFE  ' mask out the bit change
         If CheckBoxX50.CheckState = CheckState.Checked Then
-            SYSCONFIG(91) = CInt(SYSCONFIG(91)) Or 1
+            SYSCONFIG(91) = SYSCONFIG(91) Or 1
         End If
     End Sub
 
     Private Sub CheckBoxX51_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX51.CheckedChanged
-        SYSCONFIG(91) = CInt(SYSCONFIG(91)) And &HFD  ' mask out the bit change
+        SYSCONFIG(91) = SYSCONFIG(91) And &HFD  ' mask out the bit change
         If CheckBoxX51.CheckState = CheckState.Checked Then
-            SYSCONFIG(91) = CInt(SYSCONFIG(91)) Or 2
+            SYSCONFIG(91) = SYSCONFIG(91) Or 2
         End If
     End Sub
 
     Private Sub CheckBoxX52_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX52.CheckedChanged
-        SYSCONFIG(91) = CInt(SYSCONFIG(91)) And &HFB  ' mask out the bit change
+        SYSCONFIG(91) = SYSCONFIG(91) And &HFB  ' mask out the bit change
         If CheckBoxX52.CheckState = CheckState.Checked Then
-            SYSCONFIG(91) = CInt(SYSCONFIG(91)) Or 4
+            SYSCONFIG(91) = SYSCONFIG(91) Or 4
         End If
     End Sub
 
     Private Sub CheckBoxX53_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX53.CheckedChanged
-        SYSCONFIG(91) = CInt(SYSCONFIG(91)) And &HF7  ' mask out the bit change
+        SYSCONFIG(91) = SYSCONFIG(91) And &HF7  ' mask out the bit change
         If CheckBoxX53.CheckState = CheckState.Checked Then
-            SYSCONFIG(91) = CInt(SYSCONFIG(91)) Or 8
+            SYSCONFIG(91) = SYSCONFIG(91) Or 8
         End If
     End Sub
 
     Private Sub CheckBoxX54_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX54.CheckedChanged
-        SYSCONFIG(91) = CInt(SYSCONFIG(91)) And &HEF  ' mask out the bit change
+        SYSCONFIG(91) = SYSCONFIG(91) And &HEF  ' mask out the bit change
         If CheckBoxX54.CheckState = CheckState.Checked Then
-            SYSCONFIG(91) = CInt(SYSCONFIG(91)) Or &H10
+            SYSCONFIG(91) = SYSCONFIG(91) Or &H10
         End If
     End Sub
 
     Private Sub CheckBoxX55_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX55.CheckedChanged
-        SYSCONFIG(91) = CInt(SYSCONFIG(91)) And &HDF  ' mask out the bit change
+        SYSCONFIG(91) = SYSCONFIG(91) And &HDF  ' mask out the bit change
         If CheckBoxX55.CheckState = CheckState.Checked Then
-            SYSCONFIG(91) = CInt(SYSCONFIG(91)) Or &H20
+            SYSCONFIG(91) = SYSCONFIG(91) Or &H20
         End If
     End Sub
 
     Private Sub CheckBoxX56_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX56.CheckedChanged
-        SYSCONFIG(91) = CInt(SYSCONFIG(91)) And &HBF  ' mask out the bit change
+        SYSCONFIG(91) = SYSCONFIG(91) And &HBF  ' mask out the bit change
         If CheckBoxX56.CheckState = CheckState.Checked Then
-            SYSCONFIG(91) = CInt(SYSCONFIG(91)) Or &H40
+            SYSCONFIG(91) = SYSCONFIG(91) Or &H40
         End If
     End Sub
 
     Private Sub CheckBoxX57_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX57.CheckedChanged
-        SYSCONFIG(91) = CInt(SYSCONFIG(91)) And &H7F  ' mask out the bit change
+        SYSCONFIG(91) = SYSCONFIG(91) And &H7F  ' mask out the bit change
         If CheckBoxX57.CheckState = CheckState.Checked Then
-            SYSCONFIG(91) = CInt(SYSCONFIG(91)) Or &H80
+            SYSCONFIG(91) = SYSCONFIG(91) Or &H80
         End If
     End Sub
 
     Private Sub CheckBoxX58_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX58.CheckedChanged
         ' CheckBoxX58 to CheckBoxX65 map to bits 0 to 7 of byte 92.
-        SYSCONFIG(92) = CInt(SYSCONFIG(92)) And &HFE  ' mask out the bit change
+        SYSCONFIG(92) = SYSCONFIG(92) And &HFE  ' mask out the bit change
         If CheckBoxX58.CheckState = CheckState.Checked Then
-            SYSCONFIG(92) = CInt(SYSCONFIG(92)) Or 1
+            SYSCONFIG(92) = SYSCONFIG(92) Or 1
         End If
     End Sub
 
     Private Sub CheckBoxX59_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX59.CheckedChanged
-        SYSCONFIG(92) = CInt(SYSCONFIG(92)) And &HFD  ' mask out the bit change
+        SYSCONFIG(92) = SYSCONFIG(92) And &HFD  ' mask out the bit change
         If CheckBoxX59.CheckState = CheckState.Checked Then
-            SYSCONFIG(92) = CInt(SYSCONFIG(92)) Or 2
+            SYSCONFIG(92) = SYSCONFIG(92) Or 2
         End If
     End Sub
 
     Private Sub CheckBoxX60_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX60.CheckedChanged
-        SYSCONFIG(92) = CInt(SYSCONFIG(92)) And &HFB  ' mask out the bit change
+        SYSCONFIG(92) = SYSCONFIG(92) And &HFB  ' mask out the bit change
         If CheckBoxX60.CheckState = CheckState.Checked Then
-            SYSCONFIG(92) = CInt(SYSCONFIG(92)) Or 4
+            SYSCONFIG(92) = SYSCONFIG(92) Or 4
         End If
     End Sub
 
     Private Sub CheckBoxX61_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX61.CheckedChanged
-        SYSCONFIG(92) = CInt(SYSCONFIG(92)) And &HF7  ' mask out the bit change
+        SYSCONFIG(92) = SYSCONFIG(92) And &HF7  ' mask out the bit change
         If CheckBoxX61.CheckState = CheckState.Checked Then
-            SYSCONFIG(92) = CInt(SYSCONFIG(92)) Or 8
+            SYSCONFIG(92) = SYSCONFIG(92) Or 8
         End If
     End Sub
 
     Private Sub CheckBoxX62_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX62.CheckedChanged
-        SYSCONFIG(92) = CInt(SYSCONFIG(92)) And &HEF  ' mask out the bit change
+        SYSCONFIG(92) = SYSCONFIG(92) And &HEF  ' mask out the bit change
         If CheckBoxX62.CheckState = CheckState.Checked Then
-            SYSCONFIG(92) = CInt(SYSCONFIG(92)) Or &H10
+            SYSCONFIG(92) = SYSCONFIG(92) Or &H10
         End If
     End Sub
 
     Private Sub CheckBoxX63_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX63.CheckedChanged
-        SYSCONFIG(92) = CInt(SYSCONFIG(92)) And &HDF  ' mask out the bit change
+        SYSCONFIG(92) = SYSCONFIG(92) And &HDF  ' mask out the bit change
         If CheckBoxX63.CheckState = CheckState.Checked Then
-            SYSCONFIG(92) = CInt(SYSCONFIG(92)) Or &H20
+            SYSCONFIG(92) = SYSCONFIG(92) Or &H20
         End If
     End Sub
 
 
     Private Sub CheckBoxX64_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX64.CheckedChanged
-        SYSCONFIG(92) = CInt(SYSCONFIG(92)) And &HBF  ' mask out the bit change
+        SYSCONFIG(92) = SYSCONFIG(92) And &HBF  ' mask out the bit change
         If CheckBoxX64.CheckState = CheckState.Checked Then
-            SYSCONFIG(92) = CInt(SYSCONFIG(92)) Or &H40
+            SYSCONFIG(92) = SYSCONFIG(92) Or &H40
         End If
     End Sub
 
     Private Sub CheckBoxX65_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX65.CheckedChanged
-        SYSCONFIG(92) = CInt(SYSCONFIG(92)) And &H7F  ' mask out the bit change
+        SYSCONFIG(92) = SYSCONFIG(92) And &H7F  ' mask out the bit change
         If CheckBoxX65.CheckState = CheckState.Checked Then
-            SYSCONFIG(92) = CInt(SYSCONFIG(92)) Or &H80
+            SYSCONFIG(92) = SYSCONFIG(92) Or &H80
         End If
     End Sub
 
     Private Sub CheckBoxX66_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX66.CheckedChanged
         ' CheckBoxX66 to CheckBoxX73 map to bits 0 to 7 of byte 93.
-        SYSCONFIG(93) = CInt(SYSCONFIG(93)) And &HFE  ' mask out the bit change
+        SYSCONFIG(93) = SYSCONFIG(93) And &HFE  ' mask out the bit change
         If CheckBoxX66.CheckState = CheckState.Checked Then
-            SYSCONFIG(93) = CInt(SYSCONFIG(93)) Or 1
+            SYSCONFIG(93) = SYSCONFIG(93) Or 1
         End If
     End Sub
 
     Private Sub CheckBoxX67_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX67.CheckedChanged
-        SYSCONFIG(93) = CInt(SYSCONFIG(93)) And &HFD  ' mask out the bit change
+        SYSCONFIG(93) = SYSCONFIG(93) And &HFD  ' mask out the bit change
         If CheckBoxX67.CheckState = CheckState.Checked Then
-            SYSCONFIG(93) = CInt(SYSCONFIG(93)) Or 2
+            SYSCONFIG(93) = SYSCONFIG(93) Or 2
         End If
     End Sub
 
     Private Sub CheckBoxX68_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX68.CheckedChanged
-        SYSCONFIG(93) = CInt(SYSCONFIG(93)) And &HFB  ' mask out the bit change
+        SYSCONFIG(93) = SYSCONFIG(93) And &HFB  ' mask out the bit change
         If CheckBoxX68.CheckState = CheckState.Checked Then
-            SYSCONFIG(93) = CInt(SYSCONFIG(93)) Or 4
+            SYSCONFIG(93) = SYSCONFIG(93) Or 4
         End If
     End Sub
 
     Private Sub CheckBoxX69_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX69.CheckedChanged
-        SYSCONFIG(93) = CInt(SYSCONFIG(93)) And &HF7  ' mask out the bit change
+        SYSCONFIG(93) = SYSCONFIG(93) And &HF7  ' mask out the bit change
         If CheckBoxX69.CheckState = CheckState.Checked Then
-            SYSCONFIG(93) = CInt(SYSCONFIG(93)) Or 8
+            SYSCONFIG(93) = SYSCONFIG(93) Or 8
         End If
     End Sub
 
     Private Sub CheckBoxX70_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX70.CheckedChanged
-        SYSCONFIG(93) = CInt(SYSCONFIG(93)) And &HEF  ' mask out the bit change
+        SYSCONFIG(93) = SYSCONFIG(93) And &HEF  ' mask out the bit change
         If CheckBoxX70.CheckState = CheckState.Checked Then
-            SYSCONFIG(93) = CInt(SYSCONFIG(93)) Or &H10
+            SYSCONFIG(93) = SYSCONFIG(93) Or &H10
         End If
     End Sub
 
     Private Sub CheckBoxX71_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX71.CheckedChanged
-        SYSCONFIG(93) = CInt(SYSCONFIG(93)) And &HDF  ' mask out the bit change
+        SYSCONFIG(93) = SYSCONFIG(93) And &HDF  ' mask out the bit change
         If CheckBoxX71.CheckState = CheckState.Checked Then
-            SYSCONFIG(93) = CInt(SYSCONFIG(93)) Or &H20
+            SYSCONFIG(93) = SYSCONFIG(93) Or &H20
         End If
     End Sub
 
 
     Private Sub CheckBoxX72_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX72.CheckedChanged
-        SYSCONFIG(93) = CInt(SYSCONFIG(93)) And &HBF  ' mask out the bit change
+        SYSCONFIG(93) = SYSCONFIG(93) And &HBF  ' mask out the bit change
         If CheckBoxX72.CheckState = CheckState.Checked Then
-            SYSCONFIG(93) = CInt(SYSCONFIG(93)) Or &H40
+            SYSCONFIG(93) = SYSCONFIG(93) Or &H40
         End If
     End Sub
 
     Private Sub CheckBoxX73_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX73.CheckedChanged
-        SYSCONFIG(93) = CInt(SYSCONFIG(93)) And &H7F  ' mask out the bit change
+        SYSCONFIG(93) = SYSCONFIG(93) And &H7F  ' mask out the bit change
         If CheckBoxX73.CheckState = CheckState.Checked Then
-            SYSCONFIG(93) = CInt(SYSCONFIG(93)) Or &H80
+            SYSCONFIG(93) = SYSCONFIG(93) Or &H80
         End If
     End Sub
 
@@ -712,44 +712,44 @@ Partial Public Class mdi_Config
     Private Sub CheckBoxX74_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX74.CheckedChanged
         ' CheckBoxX74 to CheckBoxX79 map to bits 0 to 5 of byte 94. Bits 6 and 7 are left
         ' untouched here.
-        SYSCONFIG(94) = CInt(SYSCONFIG(94)) And &HFE   ' mask out the bit change
+        SYSCONFIG(94) = SYSCONFIG(94) And &HFE   ' mask out the bit change
         If CheckBoxX74.CheckState = CheckState.Checked Then
-            SYSCONFIG(94) = CInt(SYSCONFIG(94)) Or 1
+            SYSCONFIG(94) = SYSCONFIG(94) Or 1
         End If
     End Sub
 
     Private Sub CheckBoxX75_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX75.CheckedChanged
-        SYSCONFIG(94) = CInt(SYSCONFIG(94)) And &HFD   ' mask out the bit change
+        SYSCONFIG(94) = SYSCONFIG(94) And &HFD   ' mask out the bit change
         If CheckBoxX75.CheckState = CheckState.Checked Then
-            SYSCONFIG(94) = CInt(SYSCONFIG(94)) Or 2
+            SYSCONFIG(94) = SYSCONFIG(94) Or 2
         End If
     End Sub
 
     Private Sub CheckBoxX76_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX76.CheckedChanged
-        SYSCONFIG(94) = CInt(SYSCONFIG(94)) And &HFB   ' mask out the bit change
+        SYSCONFIG(94) = SYSCONFIG(94) And &HFB   ' mask out the bit change
         If CheckBoxX76.CheckState = CheckState.Checked Then
-            SYSCONFIG(94) = CInt(SYSCONFIG(94)) Or 4
+            SYSCONFIG(94) = SYSCONFIG(94) Or 4
         End If
     End Sub
 
     Private Sub CheckBoxX77_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX77.CheckedChanged
-        SYSCONFIG(94) = CInt(SYSCONFIG(94)) And &HF7   ' mask out the bit change
+        SYSCONFIG(94) = SYSCONFIG(94) And &HF7   ' mask out the bit change
         If CheckBoxX77.CheckState = CheckState.Checked Then
-            SYSCONFIG(94) = CInt(SYSCONFIG(94)) Or 8
+            SYSCONFIG(94) = SYSCONFIG(94) Or 8
         End If
     End Sub
 
     Private Sub CheckBoxX78_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX78.CheckedChanged
-        SYSCONFIG(94) = CInt(SYSCONFIG(94)) And &HEF   ' mask out the bit change
+        SYSCONFIG(94) = SYSCONFIG(94) And &HEF   ' mask out the bit change
         If CheckBoxX78.CheckState = CheckState.Checked Then
-            SYSCONFIG(94) = CInt(SYSCONFIG(94)) Or &H10
+            SYSCONFIG(94) = SYSCONFIG(94) Or &H10
         End If
     End Sub
 
     Private Sub CheckBoxX79_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX79.CheckedChanged
-        SYSCONFIG(94) = CInt(SYSCONFIG(94)) And &HDF   ' mask out the bit change
+        SYSCONFIG(94) = SYSCONFIG(94) And &HDF   ' mask out the bit change
         If CheckBoxX79.CheckState = CheckState.Checked Then
-            SYSCONFIG(94) = CInt(SYSCONFIG(94)) Or &H20
+            SYSCONFIG(94) = SYSCONFIG(94) Or &H20
         End If
     End Sub
 

@@ -628,7 +628,6 @@ Partial Public Class mdi_Config
     End Sub
 
     Private Sub But_LDDIPnames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_LDDIPnames.Click
-        Dim myvar() As Object
         Dim mystr As String
         Dim wake As Long
         Dim DDIPns() As Object = New Object() {"1 (FM 1)  ", _
@@ -707,7 +706,6 @@ Partial Public Class mdi_Config
                     "Unused    ", _
                     "Unused    ", _
                     "Unused    "}
-        myvar = DDIPns
         wake = MsgBox(MyRS.GetString("Z_IPbvr20_1") & SYSCONFIG(65) & MyRS.GetString("Z_IPbvr20_2"), vbYesNo + vbQuestion, Application.ProductName & " - " & MyRS.GetString("Z_SysQuery"))
         If wake = vbNo Then Exit Sub
 
@@ -717,7 +715,7 @@ Partial Public Class mdi_Config
         For cntr1 = 0 To 76 - 1
 
 
-            mystr = myvar(cntr1)
+            mystr = DDIPns(cntr1)
             cntr2 = 1
             Do While cntr2 < 11
 

@@ -444,8 +444,6 @@ Partial Public Class mdi_Config
     End Sub
 
     Private Sub TabControl4_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabControl4.Enter
-        Dim x As Integer
-        x = 1
     End Sub
 
     Private Sub TabControl4_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl4.Move

@@ -234,7 +234,7 @@ Partial Public Class mdi_Config
     ''' successive calls walk consecutive fields. Each byte becomes one character through Chr.
     ''' </summary>
     Private Function getNextConfigString(ByRef strPtr As Integer) As String
-        Dim str, str2 As String
+        Dim str As String
         str = ""
         Dim cnt2 As Integer
         For cnt2 = 0 To 9
@@ -243,8 +243,7 @@ Partial Public Class mdi_Config
         Next
         ' LTrim and RTrim remove only spaces, so a field padded with any other byte keeps that
         ' padding in the returned label. A field of ten spaces gives an empty string.
-        str2 = LTrim(RTrim(str))
-        getNextConfigString = str2
+        getNextConfigString = LTrim(RTrim(str))
     End Function
     ''' <summary>
     ''' Byte 102 holds four option bits: 1 for vaActiveBuzzer, 2 for altSurvFault, 4 for
