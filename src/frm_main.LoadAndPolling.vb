@@ -3,7 +3,7 @@ Partial Public Class frm_main
 
 #Region " "
 
-    Private b As Byte
+    Private livestep As Byte
 
 #End Region
 
@@ -206,8 +206,8 @@ loaderror:
     End Sub
 #End Region
     Private Sub tmr_USB_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmr_USB.Tick
-        If b = 0 Then        'not sure what to use as initilizor
-            b = 0
+        If livestep = 0 Then        'not sure what to use as initilizor
+            livestep = 0
         End If
 
         ' Any run-time error jumps to restarttimer, which sets the interval and re-enables the
@@ -280,26 +280,26 @@ loaderror:
                         Dim nwf As mdi_Config = i.SelectedDockContainerItem.Control
                         If nwf.TabControl1.SelectedTabIndex = 9 Then        'this is the live realtime screens enabled only when this has focus
                             If nwf.TabControl3.SelectedTabIndex = 0 Then    'zones data
-                                ' The counter b spreads the real-time reads over ticks, and each
-                                ' sub-tab reads only when b has its own value. Together with the
-                                ' increment and wrap at the end of the tick, one open config
+                                ' The counter livestep spreads the real-time reads over ticks, and
+                                ' each sub-tab reads only when livestep has its own value. Together
+                                ' with the increment and wrap at the end of the tick, one open config
                                 ' window gives a read of sub-tab 0 every 2nd tick, of sub-tab 1
                                 ' every 2nd tick and of the LCD sub-tab every 3rd tick (at 500 ms:
                                 ' 1 s, 1 s, 1.5 s).
-                                If b = 0 Then                              '/\
+                                If livestep = 0 Then                              '/\
                                     Getrealtimevalues(0)                    'these will need to be added for display too
-                                    b = b + 1                           'there is no support for these units yet
+                                    livestep = livestep + 1                           'there is no support for these units yet
                                 End If                                  '||
                             ElseIf nwf.TabControl3.SelectedTabIndex = 1 Then    'setup data         this is only called when this window is visible
-                                If b = 1 Then
+                                If livestep = 1 Then
                                     Getrealtimevalues(1)
                                     Getrealtimevalues(2)
-                                    b = b + 1
+                                    livestep = livestep + 1
                                 End If
                             Else                                                    'lcd numbers        this is only called when this window is visible
-                                If b = 2 Then
+                                If livestep = 2 Then
                                     Getrealtimevalues(3)
-                                    b = b + 1
+                                    livestep = livestep + 1
                                 End If
                             End If
                         ElseIf nwf.TabControl1.SelectedTabIndex = 10 Then                                 'this is the test mode page enabled only when this has focus
@@ -548,10 +548,10 @@ loaderror:
                 End If
             End If
         Next
-        ' b cycles through 0, 1 and 2. This step is skipped while the test page is showing,
-        ' because the jump to updatelive bypasses it.
-        b = b + 1
-        If b > 2 Then b = 0
+        ' livestep cycles through 0, 1 and 2. This step is skipped while the test page is
+        ' showing, because the jump to updatelive bypasses it.
+        livestep = livestep + 1
+        If livestep > 2 Then livestep = 0
 
         ' Test mode ends on the first tick in which no config window shows the test page, so
         ' DisableTestMode runs once per exit rather than every tick.

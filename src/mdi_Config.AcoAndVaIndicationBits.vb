@@ -312,7 +312,7 @@ Partial Public Class mdi_Config
         screenupdate()
     End Sub
 
-    '!      ANALOG CHANNEL INPUT FUNCTIONS                       ******************************************
+    '!      VA INDICATION BITS                                   ******************************************
 
     Private Sub CheckBoxX20_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBoxX20.CheckedChanged
         ' Clearing the bit first and then setting it only when Checked makes the handler

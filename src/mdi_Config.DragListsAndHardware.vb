@@ -754,8 +754,8 @@ Partial Public Class mdi_Config
         ButtonItem12.Checked = True 'user
         ButtonItem13.Checked = False 'config
         ButtonItem16.Checked = False 'advanced
-        ButtonItem1.Checked = False       'metric
-        ButtonItem2.Checked = False       'english
+        ButtonItem1.Checked = False       'pseudo inputs
+        ButtonItem2.Checked = False       'VA indications
     End Sub
 
     Private Sub ButtonItem13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem13.Click
@@ -764,8 +764,8 @@ Partial Public Class mdi_Config
         ButtonItem12.Checked = False 'user
         ButtonItem13.Checked = True 'config
         ButtonItem16.Checked = False 'advanced
-        ButtonItem1.Checked = False       'metric
-        ButtonItem2.Checked = False       'english
+        ButtonItem1.Checked = False       'pseudo inputs
+        ButtonItem2.Checked = False       'VA indications
     End Sub
 
     Private Sub ButtonItem16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonItem16.Click
@@ -774,8 +774,8 @@ Partial Public Class mdi_Config
         ButtonItem12.Checked = False 'user
         ButtonItem13.Checked = False 'config
         ButtonItem16.Checked = True 'advanced
-        ButtonItem1.Checked = False       'metric
-        ButtonItem2.Checked = False       'english
+        ButtonItem1.Checked = False       'pseudo inputs
+        ButtonItem2.Checked = False       'VA indications
     End Sub
 
     Private Sub CheckBoxX8_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CheckBoxX8.MouseUp

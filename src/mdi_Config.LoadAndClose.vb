@@ -27,8 +27,7 @@ Partial Public Class mdi_Config
     Private MyRS As System.Resources.ResourceManager = New System.Resources.ResourceManager("DALMELIA.WinFormStrings", GetType(frm_main).Assembly)
 
     ''' <summary>
-    ''' All four names here are Byte. RS485counter is a single value, and the others are arrays of
-    ''' 26, 67 and 127 bytes.
+    ''' Byte arrays of 26, 67, 127, 257 and 257 bytes.
     ''' </summary>
     Dim RXDATA(25) As Byte
     Dim TXDATA(66) As Byte

@@ -250,7 +250,7 @@ Partial Public Class mdi_Config
         End If
     End Sub
 
-#Region "RADIO STATION BROADCAST CONTROL"
+#Region "PA/VOICE ALARM OPTION"
     'PA/Voice alarm
     Private Sub CheckBoxX17_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CheckBoxX17.MouseUp
         ' Xor &H2 flips only bit 1 of byte 85 and leaves the other bits as they are. Each mouse
@@ -260,8 +260,7 @@ Partial Public Class mdi_Config
     End Sub
 #End Region
 
-#Region "MESSAGE FUNCTIONS - LEXICON"
-    'Archive tracks for messages - also includes skip to chime
+#Region "LCD TEST AND RS485 TEST LINK"
     Private Sub ButtonX36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX36.Click
         ' Each message button sets frm_main.LCDcount to a fixed number. The buttons come in pairs
         ' with consecutive values, from 31 and 32 down to 1 and 2. ButtonX56 and ButtonX22 use 128
@@ -271,7 +270,6 @@ Partial Public Class mdi_Config
     Private Sub ButtonX55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX55.Click
         frm_main.LCDcount = 32
     End Sub
-    'Timed train progress messages to clients
     Private Sub ButtonX9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonX9.Click
         frm_main.LCDcount = 29
     End Sub

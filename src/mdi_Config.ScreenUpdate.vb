@@ -1169,9 +1169,9 @@ Partial Public Class mdi_Config
                 End If
 
             ' Tabs 9 and 10 are not refreshed here.
-            Case 9 'Remote IR
+            Case 9 'Live view
 
-            Case 10 'CTL
+            Case 10 'Test page
 
         End Select
 
