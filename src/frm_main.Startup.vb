@@ -42,10 +42,6 @@ Partial Public Class frm_main
   ''' the current UI culture.
   ''' </summary>
   Public MyRS As ResourceManager = New ResourceManager("DALMELIA.WinFormStrings", GetType(frm_main).Assembly)
-  ''' <summary>
-  ''' In VB, an array declared with (n) holds n+1 elements. RT_routes has 129 bytes, and SEND_BUF
-  ''' and RECEIVE_BUF have 257 each.
-  ''' </summary>
   Public RT_routes(128) As Byte
   Public BVR_faults(128) As Byte
   Public BVR_comms(128) As Byte

@@ -121,10 +121,6 @@ Partial Public Class frm_main
     Friend WithEvents LabelItem6 As DevComponents.DotNetBar.LabelItem
 
 #Region "Dynamic Help Implementation"
-    ''' <summary>
-    ''' mHost is Nothing until assigned, so code that reaches the dynamic help host through it must
-    ''' check it first.
-    ''' </summary>
     Public mHost As IDynamicHelpHost
 
 #End Region
@@ -140,20 +136,10 @@ Partial Public Class frm_main
     Public SYSUNLOCKED As Boolean
     Public TESTUNLOCKED As Boolean
     Public SYSADMIN As String
-    ''' <summary>
-    ''' SYSLVL is a Byte and starts at 0, with a range of 0 to 255.
-    ''' </summary>
     Public SYSLVL As Byte
     ''Variables below should be included in project settings file...
     Const AppVers As String = "1.0.0.0"  ' for testing
-    ''' <summary>
-    ''' This starts as FormWindowState.Normal, the zero value of the enum.
-    ''' </summary>
     Dim bootwindowsize As FormWindowState
-    ''' <summary>
-    ''' These Byte fields hold 0 to 255. Visual Basic checks integer overflow by default, so going
-    ''' past 255 or below 0 raises OverflowException rather than wrapping.
-    ''' </summary>
     Dim Zonestr As Byte
     Dim Inputstr As Byte
     Dim DVAstr As Byte
@@ -169,35 +155,15 @@ Partial Public Class frm_main
     Dim PWMcnt As Byte
     Public LCDcount As Byte
     Dim TestMode As Boolean
-    ''' <summary>
-    ''' FWversion and CurrentFilename are Nothing until assigned. The &amp; operator treats Nothing
-    ''' as an empty string, but calling Length or Trim on it throws. String.IsNullOrEmpty tests both
-    ''' cases.
-    ''' </summary>
     Dim FWversion As String
     Dim CurrentFilename As String
 
     Dim Theme As String
-    ''' <summary>
-    ''' Theme_color starts as Color.Empty; test IsEmpty before applying it.
-    ''' </summary>
     Dim Theme_color As Color
-    ''' <summary>
-    ''' Both checksums start at 0, so they compare equal before any checksum has been computed, and
-    ''' a comparison at that point reports no difference. If they hold a sum of byte values, Integer
-    ''' has room to spare: 8,000,000 bytes of 255 total 2,040,000,000, still under Integer.MaxValue.
-    ''' </summary>
     Dim SYSCHECKSUM As Integer
     Dim SYSCHECKSUM_SAVE As Integer
-    ''' <summary>
-    ''' clickedBtn is Nothing until assigned; check it before reading its properties.
-    ''' </summary>
     Private clickedBtn As DevComponents.DotNetBar.ButtonX
     Private butname As String
-    ''' <summary>
-    ''' MaxZoneNum starts at 0, so a loop such as For i = 1 To MaxZoneNum runs no times until it is
-    ''' set.
-    ''' </summary>
     Public MaxZoneNum As Byte
 
 
@@ -207,10 +173,6 @@ Partial Public Class frm_main
     Dim m_AlertOnLoad As DevComponents.DotNetBar.Balloon
     Dim MicSystem As String
     Dim myculture As String
-    ''' <summary>
-    ''' cmdbuttons is Nothing until it is created, and each element stays Nothing until a control is
-    ''' placed in it.
-    ''' </summary>
     Dim cmdbuttons() As DevComponents.DotNetBar.ButtonX
 
     ' array for tooltip balloon

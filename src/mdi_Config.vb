@@ -17,9 +17,6 @@ Partial Public Class mdi_Config
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Starts as Nothing. Any call through it before it is assigned throws NullReferenceException.
-    ''' </summary>
     Private mHost As Innovasys.Windows.Forms.DynamicHelp.IDynamicHelpHost
     ''' <summary>
     ''' Public fields on a form belong to one form instance. VB's default instance
@@ -27,21 +24,10 @@ Partial Public Class mdi_Config
     ''' and writer must use the same instance. Starts as Nothing.
     ''' </summary>
     Public SYSPASSWORD As String
-    ''' <summary>
-    ''' Starts False.
-    ''' </summary>
     Public SYSUNLOCKED As Boolean
     Public SYSADMIN As String
-    ''' <summary>
-    ''' A Byte holds 0 to 255 and starts at 0. Assigning a value outside that range throws
-    ''' OverflowException.
-    ''' </summary>
     Public SYSLVL As Byte
 
-    ''' <summary>
-    ''' This is a compile-time literal, not read from the assembly. It does not follow the assembly
-    ''' version attributes and changes only when edited here.
-    ''' </summary>
     Private Const AppVers As String = "1.0.0.0"
 
 
@@ -55,11 +41,6 @@ Partial Public Class mdi_Config
     Dim DVAstr As Byte
     Dim Faultstr As Byte
 
-    ''' <summary>
-    ''' All of these are Byte (0 to 255). VB checks integer overflow by default, so 255 + 1 or 0 - 1
-    ''' assigned back throws OverflowException instead of wrapping to 0 or 255. Any increment or
-    ''' decrement must be clamped before the assignment.
-    ''' </summary>
     Dim AUXnum As Byte
     Dim ACOnum As Byte
     Dim ZACOnum As Byte
@@ -75,31 +56,15 @@ Partial Public Class mdi_Config
 
     Dim FWversion As String
 
-    ''' <summary>
-    ''' Nothing until a file name is stored. System.IO file methods throw ArgumentNullException when
-    ''' given a Nothing path.
-    ''' </summary>
     Dim CurrentFilename As String
 
     Dim Theme As String
-    ''' <summary>
-    ''' Color is a structure. Until assigned it is Color.Empty, whose alpha is 0, so drawing with it
-    ''' paints nothing visible. Color.Empty is also not equal to Color.Black.
-    ''' </summary>
     Dim Theme_color As Color
 
-    ''' <summary>
-    ''' Both Integers start at 0, so comparing them reports a match until at least one is computed.
-    ''' Integer tops out at 2,147,483,647, and a running sum that passes it throws OverflowException
-    ''' under the default checking.
-    ''' </summary>
     Dim SYSCHECKSUM As Integer
     Dim SYSCHECKSUM_SAVE As Integer
 
 
-    ''' <summary>
-    ''' Nothing until a button is stored. Compare it with a control using Is, not =.
-    ''' </summary>
     Dim clickedBtn As ButtonX
     Dim butname As String
 
@@ -111,10 +76,6 @@ Partial Public Class mdi_Config
     ''' </summary>
     Dim rxbuf As String
     Dim hdrfnd As Boolean
-    ''' <summary>
-    ''' Byte counter. Incrementing past 255 throws OverflowException, so it must be reset or clamped
-    ''' before it reaches 255.
-    ''' </summary>
     Dim RS485counter As Byte
 
 
@@ -124,14 +85,8 @@ Partial Public Class mdi_Config
     Dim myculture As String
 
 
-    ''' <summary>
-    ''' Nothing until allocated. Each element is Nothing until a button is stored in it.
-    ''' </summary>
     Dim cmdbuttons() As ButtonX
 
-    ''' <summary>
-    ''' Point is a structure and starts at (0, 0).
-    ''' </summary>
     Dim SuperPos As Point
 
     Friend WithEvents LabelX28 As DevComponents.DotNetBar.LabelX
