@@ -37,7 +37,7 @@ Partial Public Class frm_main
                         strtemp = ""
                         j = 0
                         Do Until j = 10
-                            strtemp = strtemp & CStr(Chr(tempform.SYSCONFIG(1216 + k)))
+                            strtemp = strtemp & Chr(tempform.SYSCONFIG(1216 + k))
                             j += 1
                             k += 1
                         Loop
@@ -69,7 +69,7 @@ Partial Public Class frm_main
                                     temp += 10
                                 Loop
                                 Do Until j = 10
-                                    strtemp = strtemp & CStr(Chr(tempform.SYSCONFIG(temp)))
+                                    strtemp = strtemp & Chr(tempform.SYSCONFIG(temp))
                                     j += 1
                                     temp += 1
                                 Loop
@@ -173,7 +173,7 @@ Partial Public Class frm_main
                                 strtemp = ""
                                 j = 0
                                 Do Until j = 10
-                                    strtemp = strtemp & CStr(Chr(tempform.SYSCONFIG(temp)))
+                                    strtemp = strtemp & Chr(tempform.SYSCONFIG(temp))
                                     j += 1
                                     temp += 1
                                 Loop
@@ -224,7 +224,7 @@ Partial Public Class frm_main
                         strtemp = ""
                         j = 0
                         Do Until j = 10
-                            strtemp = strtemp & CStr(Chr(tempform.SYSCONFIG(1216 + k)))
+                            strtemp = strtemp & Chr(tempform.SYSCONFIG(1216 + k))
                             j += 1
                             k += 1
                         Loop
